@@ -1,0 +1,4 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents M_Principale As System.Windows.Forms.MenuStrip
+    Friend WithEvents MP_Azioni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Azioni_Nascondi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Azioni_Esci As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Opzioni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Opzioni_Autostart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Opzioni_AutoTray As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MP_Opzioni_Sovrascrivi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Opzioni_Suono As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Opzioni_Mostra_MSG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MP_Opzioni_Lingua As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Italiano As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Inglese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Francese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Tedesco As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Spagnolo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Portoghese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MN_OPZ_LNG_Russo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChineseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HindiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AraboToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JappoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MP_Opzioni_Default As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Donazioni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Donazioni_Paypal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Donazioni_Sblocca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Donazioni_Sblocca_Codice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Info As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Info_PaginaUfficiale As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_info_Contatti As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Info_Email As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Info_Facebook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Info_Siti As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WwwmeldalinblogaltervistaorgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WwwantoniopriviloraltervistaorgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RennorixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Info_About As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownBar As System.Windows.Forms.StatusStrip
+    Friend WithEvents DownBar_Status_ico As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer_Window_Status As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Dir_START As System.Windows.Forms.ComboBox
+    Friend WithEvents BTN_remove_source As System.Windows.Forms.Button
+    Friend WithEvents BTN_add_source As System.Windows.Forms.Button
+End Class

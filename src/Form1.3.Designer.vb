@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BTN_remove_destination As System.Windows.Forms.Button
+    Friend WithEvents BTN_add_destination As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents SF_temp As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_backup As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_cd_dvd As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_exe_sys As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_compressi As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_documenti As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_immagini As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_video As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents SF_custom As System.Windows.Forms.RadioButton
+    Friend WithEvents SF_common As System.Windows.Forms.RadioButton
+    Friend WithEvents SF_all As System.Windows.Forms.RadioButton
+    Friend WithEvents Esegui_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Elimina_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Cestina_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Taglia_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Copia_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents EXE_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents DownBar_PA As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DownBar_PA_time As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DownBar_TT As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DownBar_TR As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DownBar_TT_time As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DownBar_TR_time As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents All_Days_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Data_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GG_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents HH_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents MM_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Timer_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Sniffer_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BTN_avvia As System.Windows.Forms.Button
+    Friend WithEvents BTN_ferma As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_PP As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar_parziale As System.Windows.Forms.ProgressBar
+    Friend WithEvents MP_Azioni_JOB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Azioni_carica As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP_Azioni_salva As System.Windows.Forms.ToolStripMenuItem
+End Class
