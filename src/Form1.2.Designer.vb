@@ -38,7 +38,7 @@ Partial Class Form1
     Friend WithEvents MP_Info_Facebook As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MP_Info_Siti As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WwwmeldalinblogaltervistaorgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WwwantoniopriviloraltervistaorgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WwwwelrerelpriviloraltervistaorgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RennorixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MP_Info_About As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DownBar As System.Windows.Forms.StatusStrip

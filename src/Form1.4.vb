@@ -1136,25 +1136,25 @@ Partial Public Class Form1
 
         Select Case Lingua
 
-            Case IngAC.IngAC_LINGUA.ENG
+            Case ZallaTia.ZallaTia_LINGUA.ENG
                 rsp = "English"
 
-            Case IngAC.IngAC_LINGUA.ITA
+            Case ZallaTia.ZallaTia_LINGUA.ITA
                 rsp = "Italiano"
 
-            Case IngAC.IngAC_LINGUA.FRA
+            Case ZallaTia.ZallaTia_LINGUA.FRA
                 rsp = "Français"
 
-            Case IngAC.IngAC_LINGUA.DEU
+            Case ZallaTia.ZallaTia_LINGUA.DEU
                 rsp = "Deutsch"
 
-            Case IngAC.IngAC_LINGUA.ESP
+            Case ZallaTia.ZallaTia_LINGUA.ESP
                 rsp = "Espanol"
 
-            Case IngAC.IngAC_LINGUA.POR
+            Case ZallaTia.ZallaTia_LINGUA.POR
                 rsp = "Português"
 
-            Case IngAC.IngAC_LINGUA.RUS
+            Case ZallaTia.ZallaTia_LINGUA.RUS
                 rsp = "Русский"
 
 

@@ -9,31 +9,31 @@ Partial Public Class Form1
 #Region "Opzioni"
 
     Private Sub ItalianoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Italiano.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.ITA)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.ITA)
     End Sub
 
     Private Sub IngleseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Inglese.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.ENG)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.ENG)
     End Sub
 
     Private Sub FranceseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Francese.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.FRA)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.FRA)
     End Sub
 
     Private Sub TedescoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Tedesco.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.DEU)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.DEU)
     End Sub
 
     Private Sub SpagnoloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Spagnolo.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.ESP)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.ESP)
     End Sub
 
     Private Sub PortogheseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Portoghese.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.POR)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.POR)
     End Sub
 
     Private Sub RussoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN_OPZ_LNG_Russo.Click
-        LOAD_OPZIONI_LINGUA(IngAC.IngAC_LINGUA.RUS)
+        LOAD_OPZIONI_LINGUA(ZallaTia.ZallaTia_LINGUA.RUS)
     End Sub
 
 #End Region

@@ -28,12 +28,12 @@ Partial Public Class Form1
                 ' The existence test looks at PROCESS_Current_File, not at the list entry N_File.
                 ' When that file is missing, the step is skipped without any message.
                 If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
-                    IngAC.IngAC_FILE_COPIA(Me.PROCESS_Lista_Totale_File_Origine(N_File), Me.PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, True)
+                    ZallaTia.ZallaTia_FILE_COPIA(Me.PROCESS_Lista_Totale_File_Origine(N_File), Me.PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, True)
                 End If
 
             Case "4" 'TAGLIA
                 If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
-                    IngAC.IngAC_FILE_TAGLIA(Me.PROCESS_Lista_Totale_File_Origine(N_File), Me.PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, False)
+                    ZallaTia.ZallaTia_FILE_TAGLIA(Me.PROCESS_Lista_Totale_File_Origine(N_File), Me.PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, False)
                 End If
 
             Case "8" 'CANCELLA
@@ -110,13 +110,13 @@ Partial Public Class Form1
         If Me.JOB_Comando_Da_Eseguire = "2" Then
             ' The status is divided by 100 and passed over a denominator of 1. A status of 50
             ' therefore shows 50%.
-            Call Gestisci_ProgressBar_Parziale(IngAC.IngAC_Status_FILE_COPIA / 100, 1)
+            Call Gestisci_ProgressBar_Parziale(ZallaTia.ZallaTia_Status_FILE_COPIA / 100, 1)
             If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
                 Dim lngLen As Long = FileLen(PROCESS_Current_File)
                 ' Rate is status times file length divided by 100 per tick. For example, status 50
                 ' on a 10,000,000-byte file after 5 ticks gives 50*10,000,000/500 = 1,000,000 per
                 ' tick.
-                Label9.Text = IngAC.IngAC_BYTE_Converter((IngAC.IngAC_Status_FILE_COPIA * lngLen) / Tmp_Cnt_Parziale, 1) & "/S"
+                Label9.Text = ZallaTia.ZallaTia_BYTE_Converter((ZallaTia.ZallaTia_Status_FILE_COPIA * lngLen) / Tmp_Cnt_Parziale, 1) & "/S"
             Else
                 ' This runs on every tick while the file is absent, so one missing file writes one
                 ' line per tick.
@@ -125,10 +125,10 @@ Partial Public Class Form1
         End If
 
         If Me.JOB_Comando_Da_Eseguire = "4" Then
-            Call Gestisci_ProgressBar_Parziale(IngAC.IngAC_Status_FILE_TAGLIA / 100, 1)
+            Call Gestisci_ProgressBar_Parziale(ZallaTia.ZallaTia_Status_FILE_TAGLIA / 100, 1)
             If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
                 Dim lngLen As Long = FileLen(PROCESS_Current_File)
-                Label9.Text = IngAC.IngAC_BYTE_Converter((IngAC.IngAC_Status_FILE_TAGLIA * lngLen) / Tmp_Cnt_Parziale, 1) & "/S"
+                Label9.Text = ZallaTia.ZallaTia_BYTE_Converter((ZallaTia.ZallaTia_Status_FILE_TAGLIA * lngLen) / Tmp_Cnt_Parziale, 1) & "/S"
             Else
                 SCRIVI_NEL_MONITOR("File Inesistente", PROCESS_Current_File)
             End If
@@ -295,7 +295,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub WwwantoniopriviloraltervistaorgToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WwwantoniopriviloraltervistaorgToolStripMenuItem.Click
+    Private Sub WwwantoniopriviloraltervistaorgToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WwwwelrerelpriviloraltervistaorgToolStripMenuItem.Click
         Dim Testo(6, 0) As String
         Testo(0, 0) = "The page will open in your browser."
         Testo(1, 0) = "La pagina verrà aperta nel tuo browser."

@@ -12,7 +12,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''''' CONTANTI PER MOVEBOT '''''
-    Private Const Codice_Est_Per As String = "Ing. Mario Rossi"
     Private Const Suono_RadioButton As Integer = 3
     Private Const Suono_CheckBox As Integer = 2
     Private Const Suono_Starter As Integer = 13

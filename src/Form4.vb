@@ -55,7 +55,7 @@ Public Class Form4
                 'Verifica ANTI BANNER
                 Dim ANTI_BANNER As Integer
                 ' The first part's character-code sum must equal the decoded fourth part plus 744.
-                ANTI_BANNER = IngAC.IngAC_BYTE_BIT_to_BYTE(ArrayCodes(3)) + 744
+                ANTI_BANNER = ZallaTia.ZallaTia_BYTE_BIT_to_BYTE(ArrayCodes(3)) + 744
                 Dim USER_INPut As Integer
                 USER_INPut = CodiceAntiBanner(ArrayCodes(0), ANTI_BANNER)
 
@@ -82,7 +82,7 @@ Public Class Form4
                 iAnswer = 0.1
                 Somme = 0
                 'Leggo la stringa e converto in valori numerici
-                sTmpData = IngAC.IngAC_CODICE_GET_SERIAL_UUID(1, False)
+                sTmpData = ZallaTia.ZallaTia_CODICE_GET_SERIAL_UUID(1, False)
                 ' Checks 2 and 3 use the machine serial plus the typed email. Any change to the
                 ' email, even a trailing space, changes both results.
                 sTmp = sTmpData + TextBox3.Text
@@ -378,7 +378,7 @@ Public Class Form4
         Label5.Text = AR(Form1.OPZ_Linguaggio, 5)
 
         'GENERA ID-CODICE AUTOMATICAMENTE
-        TextBox2.Text = IngAC.IngAC_CODICE_GET_SERIAL_UUID(1, False)
+        TextBox2.Text = ZallaTia.ZallaTia_CODICE_GET_SERIAL_UUID(1, False)
 
         If Form1.UNLOCK_CODE = "Free_Edition" Then
 
