@@ -159,7 +159,7 @@ Partial Public Class Form1
         LOAD_OPZIONI()
 
 
-        If OPZ_AutoTray = 1 Then NascondiInTrayBar()
+        If OPZ_AutoTray = 1 Then BeginInvoke(New MethodInvoker(AddressOf NascondiInTrayBar))
 
         'CARICO LA LINGUA DEL PROGRAMMA
         LOAD_OPZIONI_LINGUA(OPZ_Linguaggio)

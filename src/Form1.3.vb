@@ -246,10 +246,9 @@ Partial Public Class Form1
                 Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)
                 Riga = Riga.Substring(InStrRev(Riga, "="))
 
-                ' Left returns the whole string when it is shorter than 8 characters, but
-                ' Substring(9) then throws.
-                JOB_Timer_Quantita_di_Tempo = Microsoft.VisualBasic.Left(Riga, 8)
-                JOB_Timer_Quantita_di_Tempo_for_NU = CLng(Riga.Substring(9))
+                ' The time text and the count are written on each side of "|".
+                JOB_Timer_Quantita_di_Tempo = Riga.Split("|")(0)
+                JOB_Timer_Quantita_di_Tempo_for_NU = CLng(Riga.Split("|")(1))
 
                 Label11.Text = JOB_Timer_Quantita_di_Tempo
                 ' The NumericUpDown throws if the value lies outside its Minimum and Maximum.

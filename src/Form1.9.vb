@@ -192,7 +192,7 @@ Partial Public Class Form1
         CONTROLLA_AGGIORNAMENTI_SOFTWARE()
     End Sub
 
-    Private Sub MP_Azioni_Esci_Click(sender As Object, e As EventArgs) Handles MP_Azioni_Esci.Click
+    Private Sub MP_Azioni_Esci_Click(sender As Object, e As EventArgs) Handles MP_Azioni_Esci.Click, ToolStripMenuItem2.Click
         ESCI_DA_MOVEBOT()
     End Sub
 
@@ -236,7 +236,7 @@ Partial Public Class Form1
         NascondiInTrayBar()
     End Sub
 
-    Private Sub NotifyIcon1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+    Private Sub NotifyIcon1_MouseDoubleClick(sender As Object, e As EventArgs) Handles NotifyIcon1.MouseDoubleClick, ToolStripMenuItem1.Click
         ' This reverses the hiding steps and also leaves the form TopMost.
         NotifyIcon1.Visible = False
         Me.WindowState = FormWindowState.Normal

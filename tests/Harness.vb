@@ -10,14 +10,18 @@ Public Module Harness
         Return Path.GetDirectoryName(New Form1().Log_Path)
     End Function
 
-    Public Function StartForm1() As Form1
+    ' With keepFiles the files of the previous start stay, as when the program is started again.
+    Public Function StartForm1(Optional ByVal keepFiles As Boolean = False) As Form1
+        ZallaTia.ZallaTia_TIME_TIMER(0, False)
         Global.MoveBot_4_0_Test.My.MyProject.Forms.Form1 = Nothing
-        For Each f As String In {"mvbt.log", "mvbt.opz", "default.job", "ep_movebot_4_0.cfg", "Update.info"}
-            File.Delete(Path.Combine(Folder(), f))
-        Next
-        For Each f As String In Directory.GetFiles(Folder(), "*.COD")
-            File.Delete(f)
-        Next
+        If Not keepFiles Then
+            For Each f As String In {"mvbt.log", "mvbt.opz", "default.job", "ep_movebot_4_0.cfg", "Update.info"}
+                File.Delete(Path.Combine(Folder(), f))
+            Next
+            For Each f As String In Directory.GetFiles(Folder(), "*.COD")
+                File.Delete(f)
+            Next
+        End If
         Dim form As Form1 = Global.MoveBot_4_0_Test.My.MyProject.Forms.Form1
         form.Show()
         Application.DoEvents()
@@ -32,8 +36,67 @@ Public Module Harness
         target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(target, value)
     End Sub
 
+    ' A new empty folder for a test's own files.
+    Public Function NewFolder() As String
+        Dim d As String = Path.Combine(Path.GetTempPath(), "movebot-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ' A source folder with a.txt, b.jpg and sub/c.TXT.
+    Public Function SourceFolder() As String
+        Dim d As String = NewFolder()
+        Directory.CreateDirectory(Path.Combine(d, "sub"))
+        File.WriteAllText(Path.Combine(d, "a.txt"), "a")
+        File.WriteAllText(Path.Combine(d, "b.jpg"), "b")
+        File.WriteAllText(Path.Combine(d, "sub", "c.TXT"), "c")
+        Return d
+    End Function
+
+    ' Sets up a job on the form as the controls do and runs it with COMANDANTE_CHE_QUEVARA.
+    Public Sub RunJob(ByVal form As Form1, ByVal command As String, ByVal source As String, ByVal destination As String, Optional ByVal extensions As String = "txt")
+        form.OPZ_Mostra_MSG = 0
+        form.JOB_Cartelle_di_Origine = {source}
+        form.JOB_Cartella_di_Destinazione = destination
+        form.JOB_Estensioni_Personalizzate = extensions
+        form.JOB_Comando_Da_Eseguire = command
+        form.PROCESS_JOB_STATUS = 1
+        CallPrivate(form, "COMANDANTE_CHE_QUEVARA")
+    End Sub
+
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), ByVal seconds As Integer)
+        Dim limit As Date = Now.AddSeconds(seconds)
+        While Not condition() And Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+    End Sub
+
     Public Function LogText() As String
         Return File.ReadAllText(Path.Combine(Folder(), "mvbt.log"))
     End Function
 
 End Module
+
+''' <summary>Answers, with the given result, each modal box or dialog that opens while it is armed.</summary>
+Public Class Answerer
+    Implements IDisposable
+    Private ReadOnly timer As New Timer With {.Interval = 100}
+    Public Answered As New List(Of String)
+
+    Public Sub New(ByVal result As DialogResult)
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.Modal Then
+                                           Answered.Add(f.GetType().Name & ":" & f.Text)
+                                           f.DialogResult = result
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+    End Sub
+End Class
