@@ -6,8 +6,10 @@ Imports System.Reflection
 ''' </summary>
 Public Module Harness
 
+    ' The program's My.Application.Info.DirectoryPath: under the test runner there is no entry
+    ' assembly, so it is the folder of the program's own assembly.
     Public Function Folder() As String
-        Return Path.GetDirectoryName(New Form1().Log_Path)
+        Return Path.GetDirectoryName(GetType(Form1).Assembly.Location)
     End Function
 
     ' With keepFiles the files of the previous start stay, as when the program is started again.
