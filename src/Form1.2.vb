@@ -177,7 +177,7 @@ Partial Public Class Form1
         If OPZ_AutoKill_LOG_file = 1 And FileLen(Log_Path) > 16 * 1024 ^ 2 Then LOG_MANAGEMENT(1)
 
 
-        CONTROLLA_AGGIORNAMENTI_SOFTWARE()
+        BeginInvoke(New MethodInvoker(AddressOf CONTROLLA_AGGIORNAMENTI_SOFTWARE))
 
     End Sub
 
@@ -323,6 +323,9 @@ Partial Public Class Form1
 
     End Sub
 
+    ' Set once the exit is confirmed: Mono's Application.Exit raises Closing, which then asks no more.
+    Private USCITA_CONFERMATA As Boolean = False
+
     Private Function ESCI_DA_MOVEBOT() As Boolean
         If OPZ_Suono_ONOFF = 1 Then
             SUONA_WAV(11)
@@ -346,6 +349,7 @@ Partial Public Class Form1
 
         If MessageBox.Show(ExitMessage(OPZ_Linguaggio, 0), Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             'FACCIO USCIRE MOVEBOT
+            USCITA_CONFERMATA = True
             Application.Exit()
         Else
             RISPOSTA_ESCI_DA_MOVEBOT = False

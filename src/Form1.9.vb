@@ -197,9 +197,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
-        ' Closing goes through the same exit routine as the menu. A False result cancels the
-        ' close.
-        If ESCI_DA_MOVEBOT() = False Then e.Cancel = True
+        ' Closing goes through the same exit routine as the menu, unless the exit is already
+        ' confirmed. A False result cancels the close.
+        If Not USCITA_CONFERMATA AndAlso ESCI_DA_MOVEBOT() = False Then e.Cancel = True
         Call NotifyIcon1.Dispose()
     End Sub
 
@@ -309,9 +309,8 @@ Partial Public Class Form1
         ' removed.
         If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
             Try
-                ' The form is hidden before the browser starts and stays hidden afterwards. A
-                ' failure shows the full exception text.
-                Me.Hide()
+                ' The form is minimized after the browser starts. A failure shows the full
+                ' exception text.
                 System.Diagnostics.Process.Start("http://www.author-site.example/")
                 WindowState = FormWindowState.Minimized
             Catch ex As Exception
@@ -332,7 +331,6 @@ Partial Public Class Form1
 
         If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
             Try
-                Me.Hide()
                 System.Diagnostics.Process.Start("http://www.author-blog.example/")
                 WindowState = FormWindowState.Minimized
             Catch ex As Exception
@@ -353,7 +351,6 @@ Partial Public Class Form1
 
         If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
             Try
-                Me.Hide()
                 System.Diagnostics.Process.Start("https://www.fatcow.com/free-icons/")
                 WindowState = FormWindowState.Minimized
             Catch ex As Exception
@@ -374,7 +371,6 @@ Partial Public Class Form1
 
         If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
             Try
-                Me.Hide()
                 System.Diagnostics.Process.Start("http://www.author-blog.example/movebot-free-edition-official-page/")
                 WindowState = FormWindowState.Minimized
             Catch ex As Exception

@@ -372,7 +372,7 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Prepares the request as an e-mail. After confirmation it minimizes Form1, hides this dialog
+    ''' Prepares the request as an e-mail. After confirmation it minimizes Form1, closes this dialog
     ''' and hands a mailto URI to the shell, which opens the default mail client with subject and
     ''' body filled in. Nothing is sent from this code.
     ''' </summary>
@@ -389,9 +389,8 @@ Public Class Form3
 
                 Form1.WindowState = FormWindowState.Minimized
 
-                ' Hide does not raise Closing, so Form1 stays disabled and not topmost while this
-                ' dialog is hidden. Only closing this form restores Form1.
-                Me.Hide()
+                ' Close raises Closing, which gives Form1 back its input and TopMost.
+                Me.Close()
 
                 ' The query becomes "?subject=MVBT0n&body=" followed by the machine code. For
                 ' index 2 the subject is MVBT03. The subject picks the upgrade and the body
@@ -406,8 +405,8 @@ Public Class Form3
                     Case 0
 
                         ' Process.Start passes the URI to the shell. If no program handles mailto,
-                        ' it throws, and the Catch below reports the error while the dialog stays
-                        ' hidden.
+                        ' it throws, and the Catch below reports the error after the dialog is
+                        ' closed.
                         Process.Start(link_mailto & "?subject=MVBT01&body=" & codice)
 
                         ' Writes back the values just placed in the mail, so the form holds
@@ -467,7 +466,7 @@ Public Class Form3
             Catch ex As Exception
 
                 ' The message shows the full exception text, stack trace included. The dialog is
-                ' not shown again after the failure, and Form1 stays minimized and disabled.
+                ' not shown again after the failure, and Form1 stays minimized.
                 MsgBox(ex.ToString)
 
             End Try
@@ -488,9 +487,8 @@ Public Class Form3
 
             Try
 
-                Me.Hide()
-                ' The page opens only after this dialog is hidden, and the same Hide rule applies:
-                ' Form1 stays disabled until this form is closed.
+                Me.Close()
+                ' The page opens only after this dialog is closed, which gives Form1 back.
                 Process.Start("http://www.movebot.example/movebot-contribution/")
                 Form1.WindowState = FormWindowState.Minimized
 
@@ -513,7 +511,7 @@ Public Class Form3
 
             Try
 
-                Me.Hide()
+                Me.Close()
                 Process.Start("http://www.movebot.example/movebot-contribution/")
                 Form1.WindowState = FormWindowState.Minimized
 
@@ -576,7 +574,7 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Opens the donation page after the same confirmation and the same hide-and-minimize steps as
+    ''' Opens the donation page after the same confirmation and the same close-and-minimize steps as
     ''' the website buttons.
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
@@ -585,7 +583,7 @@ Public Class Form3
 
             Try
 
-                Me.Hide()
+                Me.Close()
                 Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_BUTTON_ID")
                 Form1.WindowState = FormWindowState.Minimized
 

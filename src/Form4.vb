@@ -407,8 +407,8 @@ Public Class Form4
         ' title.
         If MsgBox(Do_Dialog, MsgBoxStyle.OkCancel, Do_Dialog.Replace(":", "")) = MsgBoxResult.Ok Then
             Try
-                ' The dialog is TopMost, so it is hidden before the browser opens.
-                Me.Hide()
+                ' The dialog is TopMost, so it is closed before the browser opens.
+                Me.Close()
                 System.Diagnostics.Process.Start("http://author-site.example/free-edition-page/")
                 Me.WindowState = FormWindowState.Minimized
             Catch ex As Exception

@@ -80,18 +80,18 @@ Public Module Harness
 
 End Module
 
-''' <summary>Answers, with the given result, each modal box or dialog that opens while it is armed.</summary>
+''' <summary>Answers each modal box or dialog that opens while it is armed with the next of the given results (the last one repeats).</summary>
 Public Class Answerer
     Implements IDisposable
     Private ReadOnly timer As New Timer With {.Interval = 100}
     Public Answered As New List(Of String)
 
-    Public Sub New(ByVal result As DialogResult)
+    Public Sub New(ByVal ParamArray results() As DialogResult)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If f.Modal Then
                                            Answered.Add(f.GetType().Name & ":" & f.Text)
-                                           f.DialogResult = result
+                                           f.DialogResult = results(Math.Min(Answered.Count, results.Length) - 1)
                                        End If
                                    Next
                                End Sub

@@ -29,6 +29,17 @@ Public Class WindowTests
     End Sub
 
     <Test>
+    Public Sub ExitAnsweredYesAsksOnceAndEndsTheProgram()
+        Dim form As Form1 = StartForm1()
+        Using box As New Answerer(DialogResult.Yes, DialogResult.No)
+            form.MP_Azioni_Esci.PerformClick()
+            WaitFor(Function() form.IsDisposed, 5)
+            Assert.AreEqual(1, box.Answered.Count)
+        End Using
+        Assert.IsTrue(form.IsDisposed)
+    End Sub
+
+    <Test>
     Public Sub SourceFolderIsAddedAndAllAreRemovedAfterTheConfirmation()
         Dim form As Form1 = StartForm1()
         Dim folder As String = NewFolder()
@@ -207,7 +218,7 @@ Public Class WindowTests
         Using New Answerer(DialogResult.OK)
             form.WwwwelrerelpriviloraltervistaorgToolStripMenuItem.PerformClick()
         End Using
-        Assert.IsFalse(form.Visible, "the window makes way for the browser")
+        Assert.IsTrue(form.Visible, "the window stays reachable after the page")
     End Sub
 
     <Test>
@@ -241,8 +252,11 @@ Public Class WindowTests
             Assert.AreEqual(1, box.Answered.Count)
         End Using
         Assert.AreEqual(upgrades.TextBox1.Text, Clipboard.GetText())
-        upgrades.Close()
-        Assert.IsTrue(form.Enabled)
+        Assert.IsFalse(form.Enabled)
+        Using New Answerer(DialogResult.OK)
+            upgrades.Button2.PerformClick()
+        End Using
+        Assert.IsTrue(form.Enabled, "the e-mail request gives the window back")
     End Sub
 
     <Test>
