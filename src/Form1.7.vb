@@ -587,9 +587,10 @@ Partial Public Class Form1
                 DownBar_PA_time.Text = "-:-:-"
             End If
 
-            ' The job runs only on a tick where the difference is exactly 0. The timer is not
-            ' stopped here, so ticks continue afterwards.
-            If DIFF_LOL = 0 Then COMANDANTE_CHE_QUEVARA()
+            ' DateDiff truncates, so the difference is 0 in the second before the due time and in
+            ' the due second itself. The job runs only on a tick in the due second; the timer
+            ' is not stopped here, so ticks continue afterwards.
+            If DIFF_LOL = 0 And time_to_work_1 >= due_date Then COMANDANTE_CHE_QUEVARA()
         End If
 
         If JOB_Timer_Modalita = "8" Then ' subroutine-8 volume_time

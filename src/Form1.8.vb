@@ -13,7 +13,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs one whole job. It checks the destination, counts and sizes the source files, checks
     ''' free space, builds parallel source and destination lists, creates the folders, runs the
-    ''' command on each file, then counts the files found at the destination. Every error path stops
+    ''' command on each file, then counts the files found at the destination (for recycle and
+    ''' delete, the files gone from the source). Every error path stops
     ''' the timers, logs, may show a dialog and returns before STARTER.
     ''' </summary>
     Private Sub COMANDANTE_CHE_QUEVARA()
@@ -442,8 +443,12 @@ Partial Public Class Form1
                         Dim file_trovati As Long = 0
                         For id As Long = 0 To PROCESS_Numero_Totale_File - 1 'Sottrarre uno
                             Windows.Forms.Application.DoEvents()
-                            'Controllo File su Destinazione
-                            If File.Exists(PROCESS_Lista_Totale_File_Destinazione(id)) Then file_trovati += 1
+                            'Controllo File su Destinazione (cestina ed elimina: file tolto dall'origine)
+                            If JOB_Comando_Da_Eseguire = "8" Or JOB_Comando_Da_Eseguire = "16" Then
+                                If Not File.Exists(PROCESS_Lista_Totale_File_Origine(id)) Then file_trovati += 1
+                            ElseIf File.Exists(PROCESS_Lista_Totale_File_Destinazione(id)) Then
+                                file_trovati += 1
+                            End If
                         Next
 
                         If PROCESS_Numero_Totale_File = file_trovati Then
@@ -491,8 +496,8 @@ Partial Public Class Form1
                 End If
 
 
-                ' Reached by every command, so for copy, move, recycle and delete the destination
-                ' count runs a second time below.
+                ' Reached by every command, so for copy, move, recycle and delete the file count
+                ' runs a second time below.
                 SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 11) & ".") 'PROCESS_ENDED
                 Timer1.Enabled = False
                 'Controllo File
@@ -500,8 +505,12 @@ Partial Public Class Form1
                     Dim file_trovati As Long = 0
                     For id As Long = 0 To PROCESS_Numero_Totale_File - 1 'Sottrarre uno
                         Windows.Forms.Application.DoEvents()
-                        'Controllo File su Destinazione
-                        If File.Exists(PROCESS_Lista_Totale_File_Destinazione(id)) Then file_trovati += 1
+                        'Controllo File su Destinazione (cestina ed elimina: file tolto dall'origine)
+                        If JOB_Comando_Da_Eseguire = "8" Or JOB_Comando_Da_Eseguire = "16" Then
+                            If Not File.Exists(PROCESS_Lista_Totale_File_Origine(id)) Then file_trovati += 1
+                        ElseIf File.Exists(PROCESS_Lista_Totale_File_Destinazione(id)) Then
+                            file_trovati += 1
+                        End If
                     Next
 
                     If PROCESS_Numero_Totale_File = file_trovati Then

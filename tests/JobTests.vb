@@ -116,6 +116,7 @@ Public Class JobTests
         Assert.IsTrue(File.Exists(Path.Combine(source, "b.jpg")))
         Assert.AreEqual("a", File.ReadAllText(Path.Combine(dataHome, "Trash", "files", "a.txt")))
         StringAssert.Contains("Path=" & source & "/sub/c.TXT", File.ReadAllText(Path.Combine(dataHome, "Trash", "info", "c.TXT.trashinfo")))
+        StringAssert.Contains("OK 2   2", LogText())
     End Sub
 
     <Test>
@@ -127,6 +128,7 @@ Public Class JobTests
         Assert.IsFalse(File.Exists(Path.Combine(source, "b.jpg")))
         Assert.IsTrue(File.Exists(Path.Combine(source, "a.txt")))
         Assert.IsTrue(File.Exists(Path.Combine(source, "sub", "c.TXT")))
+        StringAssert.Contains("OK 1   1", LogText())
     End Sub
 
     <Test>
@@ -160,6 +162,22 @@ Public Class JobTests
         WaitFor(Function() File.Exists(Path.Combine(destination, "a.txt")), 10)
         Assert.IsTrue(File.Exists(Path.Combine(destination, "a.txt")))
         Assert.AreEqual(60, ZallaTia.ZallaTia_Status_TIME_TIMER_now, 1, "armed again for one minute")
+    End Sub
+
+    <Test>
+    Public Sub DatedJobRunsOnceAtItsDueTime()
+        Dim form As Form1 = StartForm1()
+        Dim due As Date = Now.AddSeconds(3)
+        form.Data_RadioButton.Checked = True
+        form.DateTimePicker4.Value = due.Date
+        form.DateTimePicker1.Value = due
+        form.OPZ_Mostra_MSG = 0
+        form.JOB_Cartelle_di_Origine = {SourceFolder()}
+        form.JOB_Cartella_di_Destinazione = NewFolder()
+        form.BTN_avvia.PerformClick()
+        WaitFor(Function() Now > due.AddSeconds(3), 10)
+        Assert.AreEqual(2, Split(LogText(), "Procedure ended").Length, "one run")
+        Assert.IsTrue(File.Exists(Path.Combine(form.JOB_Cartella_di_Destinazione, "a.txt")))
     End Sub
 
     <Test>
