@@ -101,9 +101,10 @@ Partial Public Class Form1
                 ' Val stops at the first non-numeric character, so an empty, zero or non-numeric
                 ' count goes to the Else branch.
                 If Int(Val(Riga)) > 0 Then 'su questa linea dovrebbe esserci il valore TOTALE degli elementi di JOB_Cartelle_di_Origine
-                    ' ReDim replaces the whole array. The combo box items are appended to whatever
-                    ' Dir_START already holds, and its text ends on the last folder.
+                    ' ReDim replaces the whole array and Dir_START is emptied, so both hold only
+                    ' this job's folders. Its text ends on the last folder.
                     ReDim JOB_Cartelle_di_Origine(Int(Val(Riga)) - 1)
+                    Dir_START.Items.Clear()
                     For X = 0 To JOB_Cartelle_di_Origine.Length - 1 'QUESTA COSA LAVORA SE E SOLO SE IL FILE DI TESTO è CORRETTAMENTE FORMATTATO
                         Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)
                         Riga = Riga.Substring(InStrRev(Riga, "="))
@@ -307,6 +308,8 @@ Partial Public Class Form1
             ' Err.Number mirrors the caught exception.
             Dim errore As String = Err.Number.ToString & " | " & Messaggi(OPZ_Linguaggio, 0) & " " & ex.Message
             Dim errore_completo As String = Err.Number.ToString & " | " & Messaggi(OPZ_Linguaggio, 0) & " " & ex.Message & vbCr & Now.Date.ToString & " " & Messaggi(OPZ_Linguaggio, 1)
+            If OPZ_Mostra_MSG = 1 Then MessageBox.Show(errore_completo, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            SCRIVI_NEL_MONITOR(errore)
         End Try
     End Sub
 

@@ -151,10 +151,8 @@ Partial Public Class Form1
         Try
             SaveFileDialog1.Filter = "MoveBot Job Files (*.mjf*)|*.mjf"   'apro la finestra di dialogo Salva che è un controllo standard
             SaveFileDialog1.InitialDirectory = Me.JOB_User_Path 'mi metto nella cartella documenti Utente
-            ' The dialog result is not checked. The save is called with whatever FileName holds
-            ' afterwards.
-            SaveFileDialog1.ShowDialog()
-            Call SALVA_JOB(SaveFileDialog1.FileName)
+            ' The job is saved only when the dialog returns OK.
+            If SaveFileDialog1.ShowDialog() = DialogResult.OK Then Call SALVA_JOB(SaveFileDialog1.FileName)
         Catch ex As Exception
             ' The failing method and the message always go to the monitor. The message box appears
             ' only when OPZ_Mostra_MSG is 1.
@@ -170,8 +168,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog1.Filter = "MoveBot Job Files (*.mjf*)|*.mjf"   'apro la finestra di dialogo Apri che è un controllo standard
             OpenFileDialog1.InitialDirectory = Me.JOB_User_Path 'mi metto nella cartella documenti Utente
-            OpenFileDialog1.ShowDialog()
-            Call LOAD_JOB(OpenFileDialog1.FileName)
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then Call LOAD_JOB(OpenFileDialog1.FileName)
         Catch ex As Exception
             Dim Module_name As String = ex.TargetSite.ToString
             Dim ex_message As String = ex.Message

@@ -91,7 +91,9 @@ Public Class Answerer
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If f.Modal Then
                                            Answered.Add(f.GetType().Name & ":" & f.Text)
-                                           f.DialogResult = results(Math.Min(Answered.Count, results.Length) - 1)
+                                           Dim result As DialogResult = results(Math.Min(Answered.Count, results.Length) - 1)
+                                           ' A file dialog takes OK only from its own button, which reads the file name.
+                                           If result = DialogResult.OK AndAlso f.GetType().DeclaringType Is GetType(CommonDialog) AndAlso f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.DialogResult = result
                                        End If
                                    Next
                                End Sub

@@ -50,7 +50,19 @@ Public Class JobTests
     <Test>
     Public Sub JobSavedAsMjfIsLoadedBackIntoTheControls()
         Dim form As Form1 = StartForm1()
-        Dim mjf As String = Path.Combine(NewFolder(), "job.mjf")
+        Dim folder As String = NewFolder()
+        Dim mjf As String = Path.Combine(folder, "job.mjf"), other As String = Path.Combine(folder, "other.mjf")
+        Dim bad As String = Path.Combine(folder, "bad.mjf")
+        File.WriteAllText(bad, "not a job file")
+        Dim useDialog As Action(Of String, String, DialogResult) = Sub(handler, file, answer)
+                                                                       form.SaveFileDialog1.FileName = file
+                                                                       form.OpenFileDialog1.FileName = file
+                                                                       Using New Answerer(answer)
+                                                                           CallPrivate(form, handler, Nothing, EventArgs.Empty)
+                                                                       End Using
+                                                                   End Sub
+        form.JOB_Cartelle_di_Origine = {"/data/other"}
+        useDialog("BTN_salva_come_Click", other, DialogResult.OK)
         form.JOB_Cartelle_di_Origine = {"/data/in", "/data/more"}
         form.Dir_DEST.Text = "/data/out"
         form.JOB_Cartella_di_Destinazione = "/data/out"
@@ -59,17 +71,15 @@ Public Class JobTests
         form.GG_RadioButton.Checked = True
         form.NumericUpDown1.Value = 3
         form.Sniffer_CheckBox.Checked = True
-        form.SaveFileDialog1.FileName = mjf
-        Using New Answerer(DialogResult.Cancel)
-            CallPrivate(form, "BTN_salva_come_Click", Nothing, EventArgs.Empty)
-        End Using
+        useDialog("BTN_salva_come_Click", mjf, DialogResult.Cancel)
+        Assert.IsFalse(File.Exists(mjf), "Cancel saves nothing")
+        useDialog("BTN_salva_come_Click", mjf, DialogResult.OK)
 
         form = StartForm1()
-        form.OpenFileDialog1.FileName = mjf
-        Using New Answerer(DialogResult.Cancel)
-            CallPrivate(form, "BTN_carica_job_Click", Nothing, EventArgs.Empty)
-        End Using
+        useDialog("BTN_carica_job_Click", other, DialogResult.OK)
+        useDialog("BTN_carica_job_Click", mjf, DialogResult.OK)
         Assert.AreEqual({"/data/in", "/data/more"}, form.JOB_Cartelle_di_Origine)
+        Assert.AreEqual({"/data/in", "/data/more"}, form.Dir_START.Items.Cast(Of String)())
         Assert.AreEqual("/data/out", form.Dir_DEST.Text)
         Assert.IsTrue(form.Taglia_RadioButton.Checked)
         Assert.IsTrue(form.Timer_RadioButton.Checked)
@@ -77,6 +87,10 @@ Public Class JobTests
         Assert.AreEqual(3, form.NumericUpDown1.Value)
         Assert.AreEqual("3.00:00:00", form.Label11.Text)
         Assert.IsTrue(form.Sniffer_CheckBox.Checked)
+        useDialog("BTN_carica_job_Click", other, DialogResult.Cancel)
+        Assert.AreEqual({"/data/in", "/data/more"}, form.JOB_Cartelle_di_Origine, "Cancel loads nothing")
+        useDialog("BTN_carica_job_Click", bad, DialogResult.OK)
+        StringAssert.Contains("{ LOAD_JOB } :Error Message: ", LogText())
     End Sub
 
     <Test>
