@@ -279,12 +279,23 @@ Public Class WindowTests
     End Sub
 
     <Test>
-    Public Sub EverySoundPlays()
+    Public Sub EverySoundIsReadByThePlayerAndTheProgramGoesOn()
         Dim form As Form1 = StartForm1()
-        form.OPZ_Suono_ONOFF = 1
+        form.MP_Opzioni_Suono.PerformClick()
+        Assert.AreEqual(1, form.OPZ_Suono_ONOFF)
+        ' The run-time keeps its SoundPlayer in a private field; a player whose stream was closed
+        ' before it read it never completes its load.
+        Dim audio As Microsoft.VisualBasic.Devices.Audio = Global.MoveBot_4_0_Test.My.MyProject.Computer.Audio
+        Dim player As Reflection.FieldInfo = GetType(Microsoft.VisualBasic.Devices.Audio).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Single(Function(f) f.FieldType Is GetType(Media.SoundPlayer))
         For sound As Byte = 1 To 21
             form.SUONA_WAV(sound)
+            Dim played As Media.SoundPlayer = player.GetValue(audio)
+            WaitFor(Function() played.IsLoadCompleted, 1)
+            Assert.IsTrue(played.IsLoadCompleted, "sound " & sound)
         Next
+        form.SCRIVI_NEL_MONITOR("after the sounds")
+        Assert.IsFalse(form.IsDisposed)
+        StringAssert.Contains("| after the sounds", LogText())
     End Sub
 
 End Class

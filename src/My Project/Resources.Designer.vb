@@ -18,129 +18,129 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property sound_01() As Byte()
+        Friend ReadOnly Property sound_01() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_01", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_01", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_02() As Byte()
+        Friend ReadOnly Property sound_02() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_02", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_02", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_03() As Byte()
+        Friend ReadOnly Property sound_03() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_03", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_03", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_04() As Byte()
+        Friend ReadOnly Property sound_04() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_04", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_04", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_05() As Byte()
+        Friend ReadOnly Property sound_05() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_05", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_05", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_06() As Byte()
+        Friend ReadOnly Property sound_06() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_06", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_06", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_07() As Byte()
+        Friend ReadOnly Property sound_07() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_07", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_07", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_08() As Byte()
+        Friend ReadOnly Property sound_08() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_08", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_08", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_09() As Byte()
+        Friend ReadOnly Property sound_09() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_09", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_09", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_10() As Byte()
+        Friend ReadOnly Property sound_10() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_10", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_10", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_11() As Byte()
+        Friend ReadOnly Property sound_11() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_11", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_11", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_12() As Byte()
+        Friend ReadOnly Property sound_12() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_12", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_12", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_13() As Byte()
+        Friend ReadOnly Property sound_13() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_13", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_13", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_14() As Byte()
+        Friend ReadOnly Property sound_14() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_14", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_14", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_15() As Byte()
+        Friend ReadOnly Property sound_15() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_15", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_15", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_16() As Byte()
+        Friend ReadOnly Property sound_16() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_16", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_16", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_17() As Byte()
+        Friend ReadOnly Property sound_17() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_17", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_17", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_18() As Byte()
+        Friend ReadOnly Property sound_18() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_18", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_18", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_19() As Byte()
+        Friend ReadOnly Property sound_19() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_19", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_19", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_20() As Byte()
+        Friend ReadOnly Property sound_20() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_20", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_20", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property sound_21() As Byte()
+        Friend ReadOnly Property sound_21() As System.IO.UnmanagedMemoryStream
             Get
-                Return CType(ResourceManager.GetObject("sound_21", resourceCulture), Byte())
+                Return ResourceManager.GetStream("sound_21", resourceCulture)
             End Get
         End Property
 
