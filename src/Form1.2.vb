@@ -44,6 +44,8 @@ Partial Public Class Form1
     Public JOB_Timer_Quantita_di_Tempo_for_NU As Long = 0
     Public JOB_Timer_Unita_di_Misura_Tempo As String = ""
     Public JOB_Sniffer As String = ""
+    ' When the files of the last run of the job were listed; every file is new until the first run.
+    Private JOB_Sniffer_Ultima_Esecuzione As Date = Date.MinValue
 
     'PUBLIC VARIABLES FOR OPERATION
     Public PROCESS_Numero_Totale_File As Long = 0

@@ -223,6 +223,8 @@ Partial Public Class Form1
 
                     Dim Cnt_Tot As Long = 0
                     Dim Cnt_num_file_cartella_orig As Long = 0
+                    Dim Sniffer_Avvio As Date = Now
+                    Dim Sniffer_File_Nuovi As Long = 0
 
                     Timer_Window_Status.Stop()
                     PROCESS_Numero_Totale_File = 0
@@ -275,6 +277,7 @@ Partial Public Class Form1
                             ' return the same files, or the fill loop indexes past the arrays.
                             Dim files As String() = ZallaTia.ZallaTia_FILE_LIST(JOB_Cartelle_di_Origine(id), JOB_Estensioni_Personalizzate, False, 0).ToArray
                             PROCESS_Numero_Totale_File += files.Count
+                            Sniffer_File_Nuovi += files.Count(Function(f) File.GetLastWriteTime(f) > JOB_Sniffer_Ultima_Esecuzione)
                             PROCESS_Dimensione_Totale_File += ZallaTia.ZallaTia_Status_FILE_ELENCO_IN_DIR_nByte
 
                         End If
@@ -284,6 +287,10 @@ Partial Public Class Form1
                     Next
 
                     SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 5), PROCESS_Numero_Totale_File)
+                    ' Sniffer: with no file written since the last run, no command runs and the job
+                    ' is armed again.
+                    If JOB_Sniffer = "|+| SNIFFER" And Sniffer_File_Nuovi = 0 Then SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 11) & ".") : STARTER() : Exit Sub
+                    JOB_Sniffer_Ultima_Esecuzione = Sniffer_Avvio
                     SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 6), ZallaTia.ZallaTia_BYTE_Converter(PROCESS_Dimensione_Totale_File, 2))
                     'Controllo disco libero
 

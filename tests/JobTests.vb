@@ -107,6 +107,21 @@ Public Class JobTests
     End Sub
 
     <Test>
+    Public Sub SnifferRunsTheCommandOnlyWhenAFileIsNew()
+        Dim form As Form1 = StartForm1()
+        Dim source As String = SourceFolder(), destination As String = NewFolder()
+        form.Sniffer_CheckBox.Checked = True
+        RunJob(form, "2", source, destination)
+        File.Delete(Path.Combine(destination, "a.txt"))
+        RunJob(form, "2", source, destination)
+        Assert.IsFalse(File.Exists(Path.Combine(destination, "a.txt")), "no new file, no command")
+        Assert.AreEqual(1, form.PROCESS_JOB_STATUS, "the job is armed again")
+        File.WriteAllText(Path.Combine(source, "new.txt"), "n")
+        RunJob(form, "2", source, destination)
+        Assert.IsTrue(File.Exists(Path.Combine(destination, "new.txt")))
+    End Sub
+
+    <Test>
     Public Sub MoveJobMovesTheFilesAndClearsTheEmptiedSubfolders()
         Dim form As Form1 = StartForm1()
         Dim source As String = SourceFolder(), destination As String = NewFolder()
