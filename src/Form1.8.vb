@@ -450,12 +450,8 @@ Partial Public Class Form1
                         Dim file_trovati As Long = 0
                         For id As Long = 0 To PROCESS_Numero_Totale_File - 1 'Sottrarre uno
                             Windows.Forms.Application.DoEvents()
-                            'Controllo File su Destinazione (cestina ed elimina: file tolto dall'origine)
-                            If JOB_Comando_Da_Eseguire = "8" Or JOB_Comando_Da_Eseguire = "16" Then
-                                If Not File.Exists(PROCESS_Lista_Totale_File_Origine(id)) Then file_trovati += 1
-                            ElseIf File.Exists(PROCESS_Lista_Totale_File_Destinazione(id)) Then
-                                file_trovati += 1
-                            End If
+                            'Controllo File su Destinazione
+                            If FILE_ELABORATO(id) Then file_trovati += 1
                         Next
 
                         If PROCESS_Numero_Totale_File = file_trovati Then
@@ -512,12 +508,8 @@ Partial Public Class Form1
                     Dim file_trovati As Long = 0
                     For id As Long = 0 To PROCESS_Numero_Totale_File - 1 'Sottrarre uno
                         Windows.Forms.Application.DoEvents()
-                        'Controllo File su Destinazione (cestina ed elimina: file tolto dall'origine)
-                        If JOB_Comando_Da_Eseguire = "8" Or JOB_Comando_Da_Eseguire = "16" Then
-                            If Not File.Exists(PROCESS_Lista_Totale_File_Origine(id)) Then file_trovati += 1
-                        ElseIf File.Exists(PROCESS_Lista_Totale_File_Destinazione(id)) Then
-                            file_trovati += 1
-                        End If
+                        'Controllo File su Destinazione
+                        If FILE_ELABORATO(id) Then file_trovati += 1
                     Next
 
                     If PROCESS_Numero_Totale_File = file_trovati Then
@@ -542,5 +534,14 @@ Partial Public Class Form1
         ' call.
         STARTER() 'Attivare Quando Tutto funziona
     End Sub
+
+    ''' <summary>
+    ''' True when file id of the job's lists is done: for recycle and delete when it is gone from
+    ''' its source path, for the other commands when it stands at its destination.
+    ''' </summary>
+    Private Function FILE_ELABORATO(ByVal id As Long) As Boolean
+        If JOB_Comando_Da_Eseguire = "8" Or JOB_Comando_Da_Eseguire = "16" Then Return Not File.Exists(PROCESS_Lista_Totale_File_Origine(id))
+        Return File.Exists(PROCESS_Lista_Totale_File_Destinazione(id))
+    End Function
 
 End Class
