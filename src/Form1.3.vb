@@ -350,6 +350,7 @@ Partial Public Class Form1
             OPZ_AutoKill_LOG_file = 1                                   '(default)
             MP_Opzioni_AutoKill_LOG.Checked = True
             OPZ_AutoStart_Windows = 0                                   '(default)
+            ZallaTia_REG_EXE_REMOVESTART(Application.ProductName)
             MP_Opzioni_Autostart.Checked = False
             OPZ_AutoTray = 0                                           '(default)
             MP_Opzioni_AutoTray.Checked = False

@@ -477,6 +477,7 @@ Partial Public Class Form1
                     End If
 
                 Else 'COMANDO ESEGUI
+                    PROCESS_Numero_Totale_File = 0
 
                     Try
                         ' Process.Start with a path opens the file through the shell. A document

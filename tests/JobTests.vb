@@ -39,11 +39,13 @@ Public Class JobTests
         Dim form As Form1 = StartForm1()
         form.MP_Opzioni_Sovrascrivi.PerformClick()
         form.MN_OPZ_LNG_Italiano.PerformClick()
+        form.MP_Opzioni_Autostart.PerformClick()
         Using New Answerer(DialogResult.Yes)
             form.MP_Opzioni_Default.PerformClick()
         End Using
         Assert.AreEqual(1, form.OPZ_Sovrascrittura)
         Assert.AreEqual(0, form.OPZ_Linguaggio)
+        Assert.IsNull(Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue(GetType(Form1).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyProductAttribute), False).Cast(Of Reflection.AssemblyProductAttribute)().Single().Product), "the Run value is gone")
         Assert.AreEqual(1, StartForm1(keepFiles:=True).OPZ_Sovrascrittura)
     End Sub
 
@@ -167,6 +169,8 @@ Public Class JobTests
         Dim script As String = Path.Combine(folder, "job.sh")
         File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch " & folder & "/ran" & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
+        RunJob(form, "2", SourceFolder(), NewFolder())
+        Dim copyLog As Integer = LogText().Length
         Using New Answerer(DialogResult.OK)
             form.Esegui_RadioButton.Checked = True
         End Using
@@ -175,6 +179,7 @@ Public Class JobTests
         RunJob(form, form.JOB_Comando_Da_Eseguire, folder, folder)
         WaitFor(Function() File.Exists(Path.Combine(folder, "ran")), 10)
         Assert.IsTrue(File.Exists(Path.Combine(folder, "ran")))
+        StringAssert.DoesNotMatch("OK |ERRORE ", LogText().Substring(copyLog), "no result line for a run")
     End Sub
 
     <Test>
