@@ -352,6 +352,7 @@ Partial Public Class Form1
         If MessageBox.Show(ExitMessage(OPZ_Linguaggio, 0), Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             'FACCIO USCIRE MOVEBOT
             USCITA_CONFERMATA = True
+            NotifyIcon1.Dispose()
             Application.Exit()
         Else
             RISPOSTA_ESCI_DA_MOVEBOT = False
