@@ -78,6 +78,13 @@ Public Module Harness
         Return File.ReadAllText(Path.Combine(Folder(), "mvbt.log"))
     End Function
 
+    ' The program's value under HKCU's Run key (named by its product, as Application.ProductName
+    ' gives it inside the program), Nothing when there is none.
+    Public Function RunValue() As Object
+        Dim name As String = GetType(Form1).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyProductAttribute), False).Cast(Of Reflection.AssemblyProductAttribute)().Single().Product
+        Return Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue(name)
+    End Function
+
 End Module
 
 ''' <summary>Answers each modal box or dialog that opens while it is armed with the next of the given results (the last one repeats).</summary>

@@ -25,12 +25,10 @@ Public Class JobTests
     <Test>
     Public Sub StartWithTheSystemWritesAndRemovesTheRunValue()
         Dim form As Form1 = StartForm1()
-        Dim run As Func(Of Microsoft.Win32.RegistryKey) = Function() Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
-        Dim name As String = GetType(Form1).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyProductAttribute), False).Cast(Of Reflection.AssemblyProductAttribute)().Single().Product
         form.MP_Opzioni_Autostart.PerformClick()
-        StringAssert.EndsWith(".exe""", CStr(run().GetValue(name)))
+        StringAssert.EndsWith(".exe""", CStr(RunValue()))
         form.MP_Opzioni_Autostart.PerformClick()
-        Assert.IsNull(run().GetValue(name))
+        Assert.IsNull(RunValue())
         Assert.AreEqual(0, StartForm1(keepFiles:=True).OPZ_AutoStart_Windows)
     End Sub
 
@@ -45,7 +43,7 @@ Public Class JobTests
         End Using
         Assert.AreEqual(1, form.OPZ_Sovrascrittura)
         Assert.AreEqual(0, form.OPZ_Linguaggio)
-        Assert.IsNull(Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue(GetType(Form1).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyProductAttribute), False).Cast(Of Reflection.AssemblyProductAttribute)().Single().Product), "the Run value is gone")
+        Assert.IsNull(RunValue(), "the Run value is gone")
         Assert.AreEqual(1, StartForm1(keepFiles:=True).OPZ_Sovrascrittura)
     End Sub
 
