@@ -197,7 +197,7 @@ Partial Public Class Form1
         ' Closing goes through the same exit routine as the menu, unless the exit is already
         ' confirmed. A False result cancels the close.
         If Not USCITA_CONFERMATA AndAlso ESCI_DA_MOVEBOT() = False Then e.Cancel = True
-        Call NotifyIcon1.Dispose()
+        If Not e.Cancel Then Call NotifyIcon1.Dispose()
     End Sub
 
     Private Sub MP_Donazioni_Paypal_Click(sender As Object, e As EventArgs) Handles MP_Donazioni_Paypal.Click

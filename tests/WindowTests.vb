@@ -23,9 +23,13 @@ Public Class WindowTests
         Using box As New Answerer(DialogResult.No)
             form.ToolStripMenuItem2.PerformClick()
             Assert.AreEqual(1, box.Answered.Count)
+            form.Close()
+            Assert.AreEqual(2, box.Answered.Count)
         End Using
         Assert.IsTrue(form.Visible)
         Assert.IsFalse(form.IsDisposed)
+        form.MP_Azioni_Nascondi.PerformClick()
+        Assert.IsNotNull(form.NotifyIcon1.Icon)
     End Sub
 
     <Test>
