@@ -273,9 +273,9 @@ Public NotInheritable Class AboutBox1
 
         'Scelgo il testo in base alla lingua scelta
         Dim sTitolo As String = Label(Form1.OPZ_Linguaggio, 0)
-        ' String.Format with no arguments still parses the text, so a brace in any column-1 entry
+        ' String.Format with no arguments still parses the text, so a brace in any column-0 entry
         ' would raise a FormatException. The current entries contain none.
-        Me.Text = String.Format(Label(Form1.OPZ_Linguaggio, 1))
+        Me.Text = String.Format(sTitolo)
         ' This label shows the assembly Description and CompanyName attributes joined by " - ",
         ' not the product name.
         Me.LabelProductName.Text = My.Application.Info.Description + " - " + My.Application.Info.CompanyName

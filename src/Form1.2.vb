@@ -419,7 +419,7 @@ Partial Public Class Form1
             Try
 
                 'CONTROLLO SE CE' UN AGGIORNAMENTO DISPONSIBILE
-                If UPDATE_FILE(2) <> Application.ProductVersion.ToString Then
+                If New Version(CStr(UPDATE_FILE(2))) > New Version(Application.ProductVersion) Then
                     'POSSO OFFRIRLO SE SOPRA.... LO STATO ONLINE è PIU AGGIONATO RISPETTO A QUELLO INSTALLATO
                     'AVVISO DELL'AGGIORNAMENTO DISPONIBILE
 

@@ -95,8 +95,8 @@ Partial Public Class Form1
                 Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)
                 ' InStrRev gives the 1-based position of the last "=", which as a 0-based
                 ' Substring start lands just after it. For example, "[Data]=01/02/2016" gives 7,
-                ' so Substring(7) is "01/02/2016". A value is read back whole only if it contains
-                ' no "=". With no "=" at all, the whole line is kept.
+                ' so Substring(7) is "01/02/2016". A value read this way comes back whole only if
+                ' it contains no "=". With no "=" at all, the whole line is kept.
                 Riga = Riga.Substring(InStrRev(Riga, "=")) 'x prendere tutto ciò che sta DOPO '='
                 ' Val stops at the first non-numeric character, so an empty, zero or non-numeric
                 ' count goes to the Else branch.
@@ -107,7 +107,8 @@ Partial Public Class Form1
                     Dir_START.Items.Clear()
                     For X = 0 To JOB_Cartelle_di_Origine.Length - 1 'QUESTA COSA LAVORA SE E SOLO SE IL FILE DI TESTO è CORRETTAMENTE FORMATTATO
                         Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)
-                        Riga = Riga.Substring(InStrRev(Riga, "="))
+                        ' A path is taken after the first "=", so it may hold one itself.
+                        Riga = Riga.Substring(InStr(Riga, "="))
                         JOB_Cartelle_di_Origine(X) = Riga
 
                         Dir_START.Items.Add(JOB_Cartelle_di_Origine(X))
@@ -122,21 +123,21 @@ Partial Public Class Form1
                     Messaggi(1, Q) = "Occorre inserire almeno percorso valido. Default: directory Desktop."
                     Messaggi(2, Q) = "Vous devez entrer au moins chemin d'accès valide. Par défaut: répertoire Desktop."
                     Messaggi(3, Q) = "Sie müssen mindestens gültigen Pfad eingeben. Standard: Desktop-Verzeichnis."
-                    Messaggi(4, Q) = "Você deve digitar pelo menos caminho válido. Padrão: diretório Desktop."
+                    Messaggi(4, Q) = "Debe introducir al menos una ruta válida. Predeterminado: directorio Escritorio."
                     Messaggi(5, Q) = "Você deve digitar pelo menos caminho válido. Padrão: diretório Desktop."
                     Messaggi(6, Q) = "Вы должны ввести хотя бы правильный путь. По умолчанию: Настольный справочник."
-                    ' The Desktop default is added only when messages are enabled. The monitor
-                    ' line is written either way.
+                    ' The message box shows only when messages are enabled. The Desktop default
+                    ' and the monitor line are added either way.
                     If OPZ_Mostra_MSG = 1 Then
                         MessageBox.Show(Messaggi(OPZ_Linguaggio, 0), My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Dir_START.Items.Add(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
-                        Dir_START.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
                     End If
+                    Dir_START.Items.Add(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
+                    Dir_START.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
                     SCRIVI_NEL_MONITOR(Messaggi(OPZ_Linguaggio, 0), "")
                 End If
 
                 Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)
-                Riga = Riga.Substring(InStrRev(Riga, "="))
+                Riga = Riga.Substring(InStr(Riga, "="))
                 JOB_Cartella_di_Destinazione = Riga
                 Dir_DEST.Text = JOB_Cartella_di_Destinazione
                 SCRIVI_NEL_MONITOR(JOB_Cartella_di_Destinazione, "")
@@ -206,7 +207,7 @@ Partial Public Class Form1
 
 
                 Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)
-                Riga = Riga.Substring(InStrRev(Riga, "="))
+                Riga = Riga.Substring(InStr(Riga, "="))
                 JOB_File_Da_Eseguire = Riga
                 EXE_TextBox.Text = JOB_File_Da_Eseguire
 

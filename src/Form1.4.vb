@@ -65,7 +65,7 @@ Partial Public Class Form1
         x = x + 1
 
         ToBeSentence(0, x) = "Select the command To be executed at the appointed time."
-        ToBeSentence(1, x) = "Rimuovere a cartella di destinazione."
+        ToBeSentence(1, x) = "Selezionare il comando da eseguire all'ora stabilita."
         ToBeSentence(2, x) = "Sélectionnez la commande à exécuter au temps désigné."
         ToBeSentence(3, x) = "Wählen Sie den Befehl, um auf die bestimmte Zeit durchgeführt werden."
         ToBeSentence(4, x) = "Seleccione el comando que se ejecutará en el tiempo señalado."
@@ -856,7 +856,7 @@ Partial Public Class Form1
         ToBeTranslated(3, i) = "Kopieren"
         ToBeTranslated(4, i) = "Copiar"
         ToBeTranslated(5, i) = "Copiar"
-        ToBeTranslated(6, i) = "Документы"
+        ToBeTranslated(6, i) = "Копировать"
 
         Copia_RadioButton.Text = ToBeTranslated(OPZ_Linguaggio, i)
         ' The Cut texts reuse the slot just read for Copy, and i is not advanced in between.

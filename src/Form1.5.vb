@@ -43,6 +43,15 @@ Partial Public Class Form1
 #Region "Selezione delle cartelle di origine e destinazione"
 
     ''' <summary>
+    ''' True when Cartella is Radice or lies inside it, by whole folder names and ignoring case. An
+    ''' empty Cartella lies inside nothing.
+    ''' </summary>
+    Private Function DENTRO_CARTELLA(ByVal Cartella As String, ByVal Radice As String) As Boolean
+        Dim s As Char = Path.DirectorySeparatorChar
+        Return Cartella <> "" AndAlso (Cartella.TrimEnd(s) & s).StartsWith(Radice.TrimEnd(s) & s, StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ''' <summary>
     ''' Checks a candidate source folder against the current list and the destination, and adds
     ''' nothing itself. Returns 0 when accepted, 1 when the folder is missing, 2 when the list limit
     ''' is reached, 3 for a duplicate, 4 for a nested folder, 5 when it equals the destination, and
@@ -161,11 +170,10 @@ Partial Public Class Form1
             If OPZ_Sotto_Cartelle = 1 Then
                 'Controllo se la cartella appartiene allo stesso ceppo di un'altra
                 For i = 0 To Dir_START.Items.Count - 1
-                    ' InStr returns a 1-based position, or 0 when not found, so a non-zero result
-                    ' in either direction means one path's text contains the other. Example:
-                    ' "C:\A" inside "C:\A\B" gives 1. ToUpper makes this test ignore case. The
-                    ' test runs only when OPZ_Sotto_Cartelle = 1.
-                    If InStr(Cartella.ToUpper, Dir_START.Items(i).ToString.ToUpper) <> 0 Or InStr(Dir_START.Items(i).ToString.ToUpper, Cartella.ToUpper) <> 0 Then
+                    ' Either path inside the other, by whole folder names and ignoring case.
+                    ' Example: "C:\A\B" lies inside "C:\A", "C:\AB" does not. The test runs only
+                    ' when OPZ_Sotto_Cartelle = 1.
+                    If DENTRO_CARTELLA(Cartella, Dir_START.Items(i).ToString) Or DENTRO_CARTELLA(Dir_START.Items(i).ToString, Cartella) Then
                         If OPZ_Mostra_MSG = 1 Then MessageBox.Show(Cartella + " : " + vbLf + vbCr + DIRMSG(OPZ_Linguaggio, 5) + ": " + Dir_START.Items(i).ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         'Scrivo nel monitor
                         SCRIVI_NEL_MONITOR(DIRMSG(OPZ_Linguaggio, 5), Cartella)
@@ -184,11 +192,11 @@ Partial Public Class Form1
                 'Controllo se la nuova cartella selezionata contiene la cartella di destinazione
             Else
                 Dim myint As Integer = 0
-                ' Non-zero when the destination text contains the new source text. Example:
-                ' destination "C:\DATA\OUT" and source "C:\DATA" gives 1 and returns 6. With no
-                ' destination chosen, Dir_DEST.Text is empty, InStr on an empty first string
-                ' returns 0, and the source is accepted.
-                myint = InStr(Dir_DEST.Text.ToUpper, Cartella.ToUpper)
+                ' Non-zero when the destination lies inside the new source. Example: destination
+                ' "C:\DATA\OUT" and source "C:\DATA" gives 1 and returns 6, "C:\DATABASE" does
+                ' not. With no destination chosen, Dir_DEST.Text is empty and the source is
+                ' accepted.
+                If DENTRO_CARTELLA(Dir_DEST.Text, Cartella) Then myint = 1
                 ' This writes the uppercased pair to the monitor on every pass through this
                 ' branch, before the containment result is known.
                 SCRIVI_NEL_MONITOR(Cartella.ToUpper, Dir_DEST.Text.ToUpper)
@@ -318,9 +326,9 @@ Partial Public Class Form1
         DIRMSG(4, i) = "Foi inserida a pasta de destino"
         DIRMSG(5, i) = "A pasta de origem é adicionado"
         DIRMSG(6, i) = "Папка назначения был вставлен"
-        ' Cleared before the dialog opens. In this handler only a passing pick or a cancel sets it
-        ' again. A cancel restores it from Dir_DEST.Text, which still holds the previous choice.
-        JOB_Cartella_di_Destinazione = ""
+        ' Set to the folder shown before the dialog opens, so a refused pick keeps the job and the
+        ' label on the same folder. In this handler only a passing pick changes it.
+        JOB_Cartella_di_Destinazione = Dir_DEST.Text
         FolderBrowserDialog1.Description = DIRMSG(OPZ_Linguaggio, 0)
         FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.Desktop
         ' A destination can be picked only once at least one source exists, because every check
@@ -354,7 +362,7 @@ Partial Public Class Form1
                         ' Unlike the source check, this nesting test runs whatever
                         ' OPZ_Sotto_Cartelle is set to. A destination inside a source, or a source
                         ' inside the destination, is always refused.
-                        If InStr(myString.ToUpper, Dir_START.Items(i).ToString.ToUpper) <> 0 Or InStr(Dir_START.Items(i).ToString.ToUpper, myString.ToUpper) <> 0 Then
+                        If DENTRO_CARTELLA(myString, Dir_START.Items(i).ToString) Or DENTRO_CARTELLA(Dir_START.Items(i).ToString, myString) Then
                             If OPZ_Mostra_MSG = 1 Then MessageBox.Show(myString + " : " + vbLf + vbCr + DIRMSG(OPZ_Linguaggio, 3) + ": " + Dir_START.Items(i).ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
                             SCRIVI_NEL_MONITOR(DIRMSG(OPZ_Linguaggio, 3), myString)
                             Exit Sub

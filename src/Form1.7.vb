@@ -539,10 +539,10 @@ Partial Public Class Form1
         If JOB_Timer_Modalita = "2" Then ' JOB_Timer_Orario
 
             Dim time_to_work_1 As String = JOB_Timer_Orario
-            ' Takes the last 8 characters of Now.ToString as the time of day, so the current
-            ' culture's date format must end in an HH:mm:ss time that TimeSpan.Parse accepts.
-            Dim ijk As System.TimeSpan = TimeSpan.Parse(Microsoft.VisualBasic.Right(Now.ToString, 8))
-            Dim xyz As System.TimeSpan = TimeSpan.Parse(time_to_work_1)
+            ' The time of day to the second and the set time, both read in the current culture's
+            ' format, so a 12-hour clock with its AM/PM marker works as well.
+            Dim ijk As System.TimeSpan = CDate(Now.ToLongTimeString).TimeOfDay
+            Dim xyz As System.TimeSpan = CDate(time_to_work_1).TimeOfDay
 
             ' Both values have whole-second resolution, so the job runs only when a tick lands
             ' inside the target second. The timer is stopped before running it, so it does not

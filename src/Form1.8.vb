@@ -163,7 +163,7 @@ Partial Public Class Form1
             ' delete.
             If JOB_Cartella_di_Destinazione = "" Then
                 STOP_ALL_TIMERs()
-                ok = str(OPZ_Linguaggio, Suono_Starter).ToLower & "."
+                ok = str(OPZ_Linguaggio, 13).ToLower & "."
                 SCRIVI_NEL_MONITOR(ok)
                 SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 8) & ".") 'PROCESS_ENDED
                 If OPZ_Mostra_MSG = 1 Then MessageBox.Show(ok, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -242,12 +242,11 @@ Partial Public Class Form1
 
                         If Directory.Exists(JOB_Cartelle_di_Origine(id)) Then
                             Gestisci_ProgressBar_Parziale(id + 1, Cnt_num_file_cartella_orig)
-                            ' InStr returns the 1-based position or 0, so any nonzero result means
-                            ' the source path text appears inside the destination path. Example:
-                            ' source C:\Data with destination C:\Data\Out gives 1 and the job
-                            ' stops, since files written there would lie inside the tree being
-                            ' read.
-                            If InStr(JOB_Cartella_di_Destinazione, JOB_Cartelle_di_Origine(id)) Then
+                            ' True when the destination is the source or lies inside it, by whole
+                            ' folder names and ignoring case. Example: source C:\Data with
+                            ' destination C:\Data\Out stops the job, since files written there
+                            ' would lie inside the tree being read; C:\Database does not.
+                            If DENTRO_CARTELLA(JOB_Cartella_di_Destinazione, JOB_Cartelle_di_Origine(id)) Then
                                 STOP_ALL_TIMERs()
                                 tmp = " " & JOB_Cartella_di_Destinazione & " -> " & JOB_Cartelle_di_Origine(id) & ":" & str(OPZ_Linguaggio, 2) & "."
 
@@ -282,7 +281,7 @@ Partial Public Class Form1
 
                         End If
 
-                        If PROCESS_JOB_STATUS = 0 Then Timer_Window_Status.Stop() : STOP_ALL_TIMERs() : Exit For
+                        If PROCESS_JOB_STATUS = 0 Then Timer_Window_Status.Stop() : STOP_ALL_TIMERs() : Exit Sub
 
                     Next
 
@@ -347,9 +346,8 @@ Partial Public Class Form1
                                 ' 25 and the last 100. The Double is rounded to an Integer on
                                 ' assignment, so with 3 files the first sets 33.
                                 ProgressBar_parziale.Value = 100 * ((1 + f) / files.Count)
-                                ' Divides by the job total, not by this folder's count. The 10th
-                                ' file of any folder in a 200-file job shows "5.0%".
-                                Label_Progress_parziale.Text = Format((1 + f) / PROCESS_Numero_Totale_File, "0.0%")
+                                ' The label shows the same share of the current folder as the bar.
+                                Label_Progress_parziale.Text = Format((1 + f) / files.Count, "0.0%")
 
                                 PROCESS_Lista_Totale_File_Origine(Cnt_Tot) = files(f)
 
@@ -371,7 +369,7 @@ Partial Public Class Form1
 
                             Next
 
-                            If PROCESS_JOB_STATUS = 0 Then Exit For
+                            If PROCESS_JOB_STATUS = 0 Then Exit Sub
                         End If
                     Next
 
@@ -442,7 +440,8 @@ Partial Public Class Form1
                         ' id indexes the source and destination lists built above.
                         Eseguo_Comandi_Che_Guevara(JOB_Comando_Da_Eseguire, id)
 
-                        If PROCESS_JOB_STATUS = 0 Then Timer_Window_Status.Stop() : STOP_ALL_TIMERs() : Exit For
+                        ' A stop ends the job here, so it is neither checked nor armed again.
+                        If PROCESS_JOB_STATUS = 0 Then Timer_Window_Status.Stop() : STOP_ALL_TIMERs() : Timer1.Enabled = False : Exit Sub
                     Next
 
                     'Controllo File

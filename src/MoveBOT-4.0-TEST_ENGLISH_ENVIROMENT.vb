@@ -225,6 +225,8 @@ Partial Public Class Form1
             FileClose(1)
 
         Catch ex As Exception
+            ' A failed read leaves file number 1 open, which would stop every later load and save.
+            FileClose(1)
             Dim Messaggio_A As String = ex.TargetSite.ToString
             Dim Messaggio_B As String = ex.Message()
 

@@ -228,6 +228,9 @@ Public Class JobTests
         StringAssert.Contains("The destination folder is contained in the source folder", LogText())
         Assert.AreEqual(0, form.PROCESS_JOB_STATUS)
         Assert.AreEqual(1, Directory.GetFiles(Path.Combine(source, "sub")).Length)
+
+        RunJob(form, "2", source, source & "-copy")
+        Assert.IsTrue(File.Exists(Path.Combine(source & "-copy", "a.txt")), "a sibling whose name starts with the source's")
     End Sub
 
     <Test>
@@ -240,6 +243,20 @@ Public Class JobTests
         Assert.AreEqual(0, form.PROCESS_JOB_STATUS)
         Assert.IsFalse(form.Timer_Window_Status.Enabled)
         Assert.IsTrue(form.BTN_avvia.Enabled)
+
+        ' A stop while the job counts, lists or copies ends it there: nothing more is logged and it
+        ' is not armed again.
+        Dim stopAt As String = Nothing
+        AddHandler form.ListBox1.SelectedIndexChanged, Sub()
+                                                           If stopAt IsNot Nothing AndAlso form.ListBox1.SelectedItem.ToString().EndsWith(stopAt) Then stopAt = Nothing : CallPrivate(form, "BTN_ferma_Click", Nothing, EventArgs.Empty)
+                                                       End Sub
+        For Each stage As String In {"| Procedure started", "| Creating file list origin / destination", "| Copy : Procedure started"}
+            stopAt = stage
+            RunJob(form, "2", SourceFolder(), NewFolder())
+            Assert.AreEqual(0, form.PROCESS_JOB_STATUS, stage)
+            Assert.IsFalse(form.Timer1.Enabled, stage)
+            StringAssert.EndsWith(stage, form.ListBox1.Items(form.ListBox1.Items.Count - 1).ToString())
+        Next
     End Sub
 
 End Class

@@ -76,9 +76,13 @@ Public Class WindowTests
         Assert.AreEqual(1, check(Path.Combine(source, "missing")))
         Assert.AreEqual(3, check(source))
         Assert.AreEqual(4, check(Path.Combine(source, "sub")))
+        Directory.CreateDirectory(source & "2")
+        Assert.AreEqual(0, check(source & "2"), "a sibling whose name starts with the source's")
         Directory.CreateDirectory(form.Dir_DEST.Text)
         Assert.AreEqual(5, check(form.Dir_DEST.Text))
         Assert.AreEqual(6, check(parent))
+        Directory.CreateDirectory(Path.Combine(parent, "ou"))
+        Assert.AreEqual(0, check(Path.Combine(parent, "ou")), "the destination's name starts with it")
         form.OPZ_Sotto_Cartelle = 0
         Assert.AreEqual(0, check(Path.Combine(source, "sub")))
         form.Dir_START.Items.Add(NewFolder())
@@ -103,6 +107,11 @@ Public Class WindowTests
             pick(refused)
             Assert.AreEqual(shown, form.Dir_DEST.Text, refused)
         Next
+        Directory.CreateDirectory(source & "-out")
+        pick(source & "-out")
+        Assert.AreEqual(source & "-out", form.Dir_DEST.Text, "a sibling whose name starts with the source's")
+        pick(source)
+        Assert.AreEqual(source & "-out", form.JOB_Cartella_di_Destinazione, "a refused pick keeps the folder shown")
         pick(destination)
         Assert.AreEqual(destination, form.Dir_DEST.Text)
         Assert.AreEqual(destination, form.JOB_Cartella_di_Destinazione)
@@ -120,6 +129,9 @@ Public Class WindowTests
             form.SF_custom.Checked = True
         End Using
         Assert.AreEqual("4", form.JOB_Modalita_Estensioni)
+        form.OPZ_Mostra_MSG = 0
+        File.WriteAllText(form.Est_Per_Path, "")
+        CallPrivate(form, "LOAD_ESTENSIONI_PERSONALIZZATE")
         form.TextBox1.Text = "pdf,doc"
         form.Button2.PerformClick()
         form.TextBox1.Text = ""
@@ -170,6 +182,15 @@ Public Class WindowTests
         StringAssert.Contains("The command will be executed at " & form.JOB_Timer_Orario, LogText())
         tick()
         Assert.AreEqual(3600, TimeSpan.Parse(form.DownBar_PA_time.Text).TotalSeconds, 2)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            form.JOB_Timer_Orario = inAnHour.ToLongTimeString()
+            tick()
+            Assert.AreEqual(3600, TimeSpan.Parse(form.DownBar_PA_time.Text).TotalSeconds, 2, "a 12-hour clock")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         form.Data_RadioButton.Checked = True
         form.DateTimePicker4.Value = inAnHour.Date
@@ -231,7 +252,7 @@ Public Class WindowTests
         form.MN_OPZ_LNG_Italiano.PerformClick()
         form.MP_Info_About.PerformClick()
         Dim about As AboutBox1 = Forms.AboutBox1
-        Assert.AreEqual("Licenza", about.Text)
+        Assert.AreEqual("About...", about.Text)
         Assert.AreEqual("Versione 4.0.100.0", about.LabelVersion.Text)
         StringAssert.Contains("ZallaTia", about.LabelProductName.Text)
         StringAssert.StartsWith("COPYRIGHT (C) 2013-2077, ZALLATIA", about.TextBoxDescription.Text)
