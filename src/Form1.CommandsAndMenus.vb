@@ -93,7 +93,7 @@ Partial Public Class Form1
     '####### START BUTTON
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         DateTimePicker1.Text = "10:00:00"
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(9)
+        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Tic)
     End Sub
 
     '####### TIMER
@@ -142,12 +142,12 @@ Partial Public Class Form1
 
     '####### BOTTONI
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(1)
+        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Button)
         TextBox1.Text = ""
     End Sub
 
     Private Sub BTN_salva_come_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_salva_come.Click
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(1)
+        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Button)
         Try
             SaveFileDialog1.Filter = "MoveBot Job Files (*.mjf*)|*.mjf"   'apro la finestra di dialogo Salva che è un controllo standard
             SaveFileDialog1.InitialDirectory = Me.JOB_User_Path 'mi metto nella cartella documenti Utente
@@ -164,7 +164,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BTN_carica_job_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_carica_job.Click
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(1)
+        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Button)
         Try
             OpenFileDialog1.Filter = "MoveBot Job Files (*.mjf*)|*.mjf"   'apro la finestra di dialogo Apri che è un controllo standard
             OpenFileDialog1.InitialDirectory = Me.JOB_User_Path 'mi metto nella cartella documenti Utente

@@ -50,7 +50,7 @@ Partial Public Class Form1
         ' Donkey_for_Sound_at_Start is True. Unchecking disables TextBox1 but clears ReadOnly, so
         ' if other code enables it again it accepts typing.
         If SF_common.Checked = False Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
             TextBox1.Enabled = False : TextBox1.ReadOnly = False
 
         ElseIf SF_common.Checked = True Then
@@ -81,7 +81,7 @@ Partial Public Class Form1
         ' JOB_Estensioni_Personalizzate as that call leaves it. All eight category handlers use
         ' this order.
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim CounterMyLanguages As Integer = 0
         ' Column 0 holds the "(+)" text logged on check, column 1 the "(-)" text logged on
@@ -126,7 +126,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SF_compressi_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_compressi.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim LanguageCounter As Integer = 0
         Dim MultiLingua(6, 1) As String
@@ -161,7 +161,7 @@ Partial Public Class Form1
 
     Private Sub SF_video_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_video.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim LanguageCounter As Integer = 0
         Dim MultiLingua(6, 1) As String
@@ -196,7 +196,7 @@ Partial Public Class Form1
 
     Private Sub SF_exe_sys_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_exe_sys.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim LanguageCounter As Integer = 0
         Dim MultiLingua(6, 1) As String
@@ -231,7 +231,7 @@ Partial Public Class Form1
 
     Private Sub SF_immagini_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_immagini.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim CounterMyLanguages As Integer = 0
         Dim MultiLingua(6, 1) As String
@@ -266,7 +266,7 @@ Partial Public Class Form1
 
     Private Sub SF_cd_dvd_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_cd_dvd.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim CounterMyLanguages As Integer = 0
         Dim MultiLingua(6, 1) As String '1=vettore
@@ -301,7 +301,7 @@ Partial Public Class Form1
 
     Private Sub SF_documenti_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_documenti.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim CounterMyLanguages As Integer = 0
         Dim MultiLingua(6, 1) As String '1=vettore
@@ -335,7 +335,7 @@ Partial Public Class Form1
 
     Private Sub SF_temp_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_temp.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim CounterMyLanguages As Integer = 0
         Dim MultiLingua(6, 1) As String
@@ -370,7 +370,7 @@ Partial Public Class Form1
 
     Private Sub SF_backup_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SF_backup.CheckedChanged
         GESTISCI_ESTENSIONI_COMMON()
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
 
         Dim CounterMyLanguages As Integer = 0
         Dim MultiLingua(6, 1) As String '1=vettore
@@ -403,7 +403,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
 
         ' The sound plays before saving, whatever the result. A False return from
         ' SALVA_ESTENSIONI_PERSONALIZZATE logs nothing here.
@@ -447,7 +447,7 @@ Partial Public Class Form1
         'NB: Non si possono abilitare/disabilitare i CheckBox o i RadioButton come si farebbe coi TextBox o ListBox
 
         If sender.Checked = False Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Comando_Da_Eseguire = "2"
 
@@ -467,7 +467,7 @@ Partial Public Class Form1
         'NB: Non si possono abilitare/disabilitare i CheckBox o i RadioButton come si farebbe coi TextBox o ListBox
 
         If sender.Checked = False Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             ' Same steps as Copia_RadioButton_CheckedChanged, with code "4".
             JOB_Comando_Da_Eseguire = "4"
@@ -486,7 +486,7 @@ Partial Public Class Form1
         'NB: Non si possono abilitare/disabilitare i CheckBox o i RadioButton come si farebbe coi TextBox o ListBox
 
         If sender.Checked = False Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             ' The text "8" here is the command code. SF_common also stores "8", but in
             ' JOB_Modalita_Estensioni, which is a separate field.
@@ -509,7 +509,7 @@ Partial Public Class Form1
         'NB: Non si possono abilitare/disabilitare i CheckBox o i RadioButton come si farebbe coi TextBox o ListBox
 
         If sender.Checked = False Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Comando_Da_Eseguire = "16"
 
@@ -572,7 +572,7 @@ Partial Public Class Form1
             'NB: Non si possono abilitare/disabilitare i CheckBox o i RadioButton come si farebbe coi TextBox o ListBox
 
             If sender.Checked = False Then
-                If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+                If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
                 'non può ricevere un path e/o un proprio nome di file da eseguire
                 EXE_TextBox.Enabled = False : Button5.Enabled = False : Button7.Enabled = False : Button8.Enabled = False
                 GroupBox1.Enabled = True : GroupBox2.Enabled = True
@@ -594,7 +594,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
 
         Dim LingueCounter As Integer = 0
         Dim MultiLingua(6, 0) As String '1=array multidimensionale

@@ -214,7 +214,7 @@ Partial Public Class Form1
     End Function
 
     Private Sub BTN_add_source_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_add_source.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Dim DIRMSG(0 To 6, 0 To 1) As String
         Dim i As Integer = 0
         Dim ANR As Byte
@@ -267,7 +267,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BTN_add_destination_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_add_destination.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Dim DIRMSG(0 To 6, 0 To 6) As String
         Dim i As Integer = 0
         i = 0
@@ -391,7 +391,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BTN_remove_source_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_remove_source.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Dim DIRMSG(0 To 6, 0 To 0) As String
         Dim i As Integer = 0
         i = 0
@@ -415,7 +415,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BTN_remove_destination_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_remove_destination.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Dim DIRMSG(0 To 6, 0 To 0) As String
         Dim i As Integer = 0
         i = 0
@@ -429,7 +429,7 @@ Partial Public Class Form1
         If MessageBox.Show(DIRMSG(OPZ_Linguaggio, 0), My.Application.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             JOB_Cartella_di_Destinazione = ""
             Dir_DEST.Text = ""
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         End If
     End Sub
 
@@ -438,7 +438,7 @@ Partial Public Class Form1
 #Region "User open directries in folder"
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OpenSourceFolder.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         'Call the explorer foldeer if is possible
         Dim DIRMSG(0 To 6, 0 To 0) As String
         Dim i As Integer = 0
@@ -468,7 +468,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OpenDestinationFolder.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Dim DIRMSG(0 To 6, 0 To 0) As String
         Dim i As Integer = 0
         i = 0
@@ -512,7 +512,7 @@ Partial Public Class Form1
         ' CheckedChanged fires on both checking and unchecking. Switching to the custom option
         ' unchecks this one, and this branch then shows the extension box.
         If SF_all.Checked = False Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
             TextBox1.Visible = True
         Else
             TextBox1.Visible = False
@@ -561,7 +561,7 @@ Partial Public Class Form1
             TextBox1.Enabled = False
             Button2.Visible = False
             Button12.Visible = False
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             Panel6.Enabled = False
             TextBox1.Enabled = True

@@ -457,7 +457,7 @@ Partial Public Class Form1
                             SCRIVI_NEL_MONITOR("OK " & PROCESS_Numero_Totale_File & "   " & file_trovati, "")
                             Gestisci_ProgressBar_Parziale(100, 1)
                             Gestisci_ProgressBar_Totale(100, 1)
-                            If Donkey_for_Sound_at_Start Then SUONA_WAV(7)
+                            If Donkey_for_Sound_at_Start Then SUONA_WAV(Suono_Success)
 
                             ' Source folders are removed only after every destination file was
                             ' found, and only for move with OPZ_Sovrascrittura set to 1.
@@ -470,7 +470,7 @@ Partial Public Class Form1
                             End If
                         Else
                             SCRIVI_NEL_MONITOR("ERRORE " & PROCESS_Numero_Totale_File & "   " & file_trovati, "")
-                            If Donkey_for_Sound_at_Start Then SUONA_WAV(4)
+                            If Donkey_for_Sound_at_Start Then SUONA_WAV(Suono_Error)
                             ZallaTia.ZallaTia_TIME_SLEEP(1000)
                         End If
                     End If
@@ -516,10 +516,10 @@ Partial Public Class Form1
                         SCRIVI_NEL_MONITOR("OK " & PROCESS_Numero_Totale_File & "   " & file_trovati, "")
                         Gestisci_ProgressBar_Parziale(100, 1)
                         Gestisci_ProgressBar_Totale(100, 1)
-                        If Donkey_for_Sound_at_Start Then SUONA_WAV(7)
+                        If Donkey_for_Sound_at_Start Then SUONA_WAV(Suono_Success)
                     Else
                         SCRIVI_NEL_MONITOR("ERRORE " & PROCESS_Numero_Totale_File & "   " & file_trovati, "")
-                        If Donkey_for_Sound_at_Start Then SUONA_WAV(4)
+                        If Donkey_for_Sound_at_Start Then SUONA_WAV(Suono_Error)
                         ZallaTia.ZallaTia_TIME_SLEEP(1000)
                     End If
                 End If

@@ -438,7 +438,7 @@ Partial Public Class Form1
                     Form2.Label4.Text = UPDATE_FILE(3)
                     Form2.Label7.Show()
                     Form2.Show()
-                    SUONA_WAV(1)
+                    SUONA_WAV(Suono_Button)
                 Else
                     'NO UUPDATE
                     SCRIVI_NEL_MONITOR(CONTROLLO_AGGIORNAMENTI_STRING(OPZ_Linguaggio, 1), CStr(UPDATE_FILE(2)))

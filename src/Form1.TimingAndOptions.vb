@@ -10,7 +10,7 @@ Partial Public Class Form1
 #Region " BOTTONI WEB O PROGRAMMA "
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         ' FileName is cleared so the dialog does not preselect the previous choice.
         OpenFileDialog1.InitialDirectory = 0
         OpenFileDialog1.FileName = ""
@@ -24,7 +24,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Try
             System.Diagnostics.Process.Start(EXE_TextBox.Text)
             Me.WindowState = FormWindowState.Minimized
@@ -93,14 +93,14 @@ Partial Public Class Form1
     ''' uses the current picker values.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(9)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Tic)
         JOB_Timer_Orario = DateTimePicker1.Text
         JOB_Timer_Data = DateTimePicker4.Text
         MESSAGGIO_SETTORE_TEMPO()
     End Sub
 
     Private Sub DateTimePicker4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker4.ValueChanged
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         JOB_Timer_Orario = DateTimePicker1.Text
         JOB_Timer_Data = DateTimePicker4.Text
         MESSAGGIO_SETTORE_TEMPO()
@@ -115,7 +115,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub All_Days_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles All_Days_RadioButton.CheckedChanged
         If Not sender.Checked Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Timer_Modalita = "2" ' SUBROUTINE 2 
             JOB_Timer_Orario = DateTimePicker1.Text
@@ -129,7 +129,7 @@ Partial Public Class Form1
 
     Private Sub Data_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Data_RadioButton.CheckedChanged
         If Not sender.Checked Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Timer_Modalita = "4" ' SUBROUTINE 4
             JOB_Timer_Data = DateTimePicker4.Text
@@ -197,7 +197,7 @@ Partial Public Class Form1
 
         Try
 
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
 
             If Comando = 0 Then
                 Me.WindowState = FormWindowState.Minimized
@@ -206,8 +206,7 @@ Partial Public Class Form1
 
 
             If Comando = 1 Then
-                ' 6 is DialogResult.Yes.
-                If MessageBox.Show(testi(OPZ_Linguaggio, 3), testi(OPZ_Linguaggio, 1), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = 6 Then
+                If MessageBox.Show(testi(OPZ_Linguaggio, 3), testi(OPZ_Linguaggio, 1), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     Kill(Log_Path)
                     MessageBox.Show(testi(OPZ_Linguaggio, 2), testi(OPZ_Linguaggio, 1), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
@@ -229,7 +228,7 @@ Partial Public Class Form1
 
     Private Sub Timer_RadioButton_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_RadioButton.CheckedChanged
         If Not sender.Checked Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             Panel1.Enabled = True
             DateTimePicker1.Enabled = False
@@ -245,7 +244,7 @@ Partial Public Class Form1
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
         Dim tempo As System.TimeSpan
 
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(9)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Tic)
 
         Donkey_for_NumericUpDown1 = True
         ' STARTER reads this raw count, not the formatted text, when it computes the timer length.
@@ -282,7 +281,7 @@ Partial Public Class Form1
 #Region "Attiva Sniffing Transazioni "
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sniffer_CheckBox.CheckedChanged
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(2)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
         Dim mytesto As String = sender.text
         ' This keeps the text up to and including the first ":". If there is no colon, InStr
         ' returns 0 and the result is an empty string.
@@ -303,7 +302,7 @@ Partial Public Class Form1
 
     Private Sub MM_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MM_RadioButton.CheckedChanged
         If Not sender.Checked Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Timer_Orario = DateTimePicker1.Text
             JOB_Timer_Unita_di_Misura_Tempo = "2"
@@ -316,7 +315,7 @@ Partial Public Class Form1
 
     Private Sub HH_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HH_RadioButton.CheckedChanged
         If Not sender.Checked Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Timer_Orario = DateTimePicker1.Text
             JOB_Timer_Unita_di_Misura_Tempo = "4"
@@ -330,7 +329,7 @@ Partial Public Class Form1
 
     Private Sub GG_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GG_RadioButton.CheckedChanged
         If Not sender.Checked Then
-            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(3)
+            If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_RadioButton)
         Else
             JOB_Timer_Orario = DateTimePicker1.Text
             JOB_Timer_Unita_di_Misura_Tempo = "8"
@@ -347,7 +346,7 @@ Partial Public Class Form1
 #Region " BOTTONE: LOG FILES "
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         LOG_MANAGEMENT(1)
     End Sub
 
@@ -480,13 +479,13 @@ Partial Public Class Form1
 #Region " BOTTONNI SU: EXE "
 
     Private Sub BTN_salva_in_default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_salva_in_default.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         SALVA_JOB("")
     End Sub
 
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         SF_audio.Checked = False
         SF_video.Checked = False
         SF_immagini.Checked = False
@@ -499,7 +498,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(1)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         SF_audio.Checked = True
         SF_video.Checked = True
         SF_immagini.Checked = True
