@@ -178,7 +178,7 @@ Partial Public Class Form1
     End Sub
 
     '####### MENU PRINCIPALE
-    Private Sub MP_Info_Aggiornamenti_Click_1(sender As Object, e As EventArgs) Handles MP_Info_Aggiornamenti.Click
+    Private Sub MP_Info_Aggiornamenti_Click(sender As Object, e As EventArgs) Handles MP_Info_Aggiornamenti.Click
         If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
         ' This form is disabled and loses TopMost while Form2 is shown on top. The user can then
         ' work only in Form2.

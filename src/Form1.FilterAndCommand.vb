@@ -402,7 +402,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
 
         ' The sound plays before saving, whatever the result. A False return from

@@ -437,7 +437,7 @@ Partial Public Class Form1
 
 #Region "User open directries in folder"
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OpenSourceFolder.Click
+    Private Sub BTN_OpenSourceFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OpenSourceFolder.Click
         If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         'Call the explorer foldeer if is possible
         Dim DIRMSG(0 To 6, 0 To 0) As String
@@ -467,7 +467,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OpenDestinationFolder.Click
+    Private Sub BTN_OpenDestinationFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OpenDestinationFolder.Click
         If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Dim DIRMSG(0 To 6, 0 To 0) As String
         Dim i As Integer = 0

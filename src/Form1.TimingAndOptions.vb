@@ -280,7 +280,7 @@ Partial Public Class Form1
 
 #Region "Attiva Sniffing Transazioni "
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sniffer_CheckBox.CheckedChanged
+    Private Sub Sniffer_CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sniffer_CheckBox.CheckedChanged
         If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_CheckBox)
         Dim mytesto As String = sender.text
         ' This keeps the text up to and including the first ":". If there is no colon, InStr
@@ -383,7 +383,7 @@ Partial Public Class Form1
         OPZIONI_SALVA()
     End Sub
 
-    Private Sub MP_Opzioni_Ignora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MP_Opzioni_Mostra_MSG.Click
+    Private Sub MP_Opzioni_Mostra_MSG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MP_Opzioni_Mostra_MSG.Click
         If sender.Checked Then
             OPZ_Mostra_MSG = 1
         Else
