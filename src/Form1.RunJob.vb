@@ -297,17 +297,17 @@ Partial Public Class Form1
 
                         Try
                             'Controllo che ci sia spazio libero nella cartella di destinazione
-                            Dim flskl As New DriveInfo(Path.GetPathRoot(JOB_Cartella_di_Destinazione))
+                            Dim Disco_Destinazione As New DriveInfo(Path.GetPathRoot(JOB_Cartella_di_Destinazione))
                             ' AvailableFreeSpace is the space usable by the current user, so disk
                             ' quotas are taken into account.
-                            Dim avd As Long = flskl.AvailableFreeSpace
+                            Dim Spazio_Libero As Long = Disco_Destinazione.AvailableFreeSpace
 
                             ' Strict comparison: free space exactly equal to the total passes.
-                            If avd < PROCESS_Dimensione_Totale_File Then
+                            If Spazio_Libero < PROCESS_Dimensione_Totale_File Then
                                 STOP_ALL_TIMERs()
-                                Dim tmpd As String = Path.GetPathRoot(JOB_Cartella_di_Destinazione).ToString & " -> " & str(OPZ_Linguaggio, 7) & ":" & vbLf & ZallaTia.ZallaTia_BYTE_Converter(avd, 2) & "<" & ZallaTia.ZallaTia_BYTE_Converter(PROCESS_Dimensione_Totale_File, 2)
+                                Dim tmpd As String = Path.GetPathRoot(JOB_Cartella_di_Destinazione) & " -> " & str(OPZ_Linguaggio, 7) & ":" & vbLf & ZallaTia.ZallaTia_BYTE_Converter(Spazio_Libero, 2) & "<" & ZallaTia.ZallaTia_BYTE_Converter(PROCESS_Dimensione_Totale_File, 2)
 
-                                SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 7), avd.ToString & " bytes" & " <" & PROCESS_Dimensione_Totale_File.ToString & " bytes")
+                                SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 7), Spazio_Libero.ToString & " bytes" & " <" & PROCESS_Dimensione_Totale_File.ToString & " bytes")
                                 SCRIVI_NEL_MONITOR(str(OPZ_Linguaggio, 8) & ".") 'PROCESS_ENDED
                                 If OPZ_Mostra_MSG = 1 Then MessageBox.Show(tmpd, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 Exit Sub

@@ -540,13 +540,13 @@ Partial Public Class Form1
             Dim time_to_work_1 As String = JOB_Timer_Orario
             ' The time of day to the second and the set time, both read in the current culture's
             ' format, so a 12-hour clock with its AM/PM marker works as well.
-            Dim ijk As System.TimeSpan = CDate(Now.ToLongTimeString).TimeOfDay
-            Dim xyz As System.TimeSpan = CDate(time_to_work_1).TimeOfDay
+            Dim Ora_Attuale As System.TimeSpan = CDate(Now.ToLongTimeString).TimeOfDay
+            Dim Ora_Impostata As System.TimeSpan = CDate(time_to_work_1).TimeOfDay
 
             ' Both values have whole-second resolution, so the job runs only when a tick lands
             ' inside the target second. The timer is stopped before running it, so it does not
             ' fire twice in that second.
-            If ijk = xyz Then
+            If Ora_Attuale = Ora_Impostata Then
                 DownBar_PA_time.Text = "-:-:-"
                 sender.stop()
                 COMANDANTE_CHE_QUEVARA()
@@ -554,15 +554,15 @@ Partial Public Class Form1
 
             ' After a run, the else branch below still executes on this same tick and shows the
             ' wrap-around countdown.
-            If ijk < xyz Then
-                Dim diff As System.TimeSpan = xyz.Subtract(ijk)
+            If Ora_Attuale < Ora_Impostata Then
+                Dim diff As System.TimeSpan = Ora_Impostata.Subtract(Ora_Attuale)
                 DownBar_PA_time.Text = diff.ToString()
             Else
                 ' The target has passed for today, so the countdown wraps to tomorrow. Example:
                 ' target 08:00:00, now 09:00:00 gives 08:00:00 + 23:59:59 - 09:00:00 = 22:59:59.
                 Dim x1 As System.TimeSpan = New System.TimeSpan(23, 59, 59)
-                Dim x2 As System.TimeSpan = xyz.Add(x1)
-                Dim x3 As System.TimeSpan = x2.Subtract(ijk)
+                Dim x2 As System.TimeSpan = Ora_Impostata.Add(x1)
+                Dim x3 As System.TimeSpan = x2.Subtract(Ora_Attuale)
                 DownBar_PA_time.Text = x3.ToString()
             End If
         End If
