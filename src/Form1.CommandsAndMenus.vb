@@ -8,45 +8,42 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Richiesto da Progettazione Windows Form
-
-
     '####### DISPATCHER
     Private Sub Eseguo_Comandi_Che_Guevara(ByVal Comando As String, ByVal N_File As Long)
         ' Only an OPZ_Sovrascrittura of 0 turns overwriting off. Any other value allows it.
         Dim TMP_Con_Sovrascrittura As Boolean = True
 
-        If Me.OPZ_Sovrascrittura = 0 Then
+        If OPZ_Sovrascrittura = 0 Then
             TMP_Con_Sovrascrittura = False
         End If
 
         ' The job code is held as text and matched as "2" copy, "4" move, "8" recycle and "16"
         ' permanent delete. Any other value, including "02", does nothing.
-        Select Case Me.JOB_Comando_Da_Eseguire
+        Select Case JOB_Comando_Da_Eseguire
 
             Case "2" 'COPIA
                 ' The existence test looks at PROCESS_Current_File, not at the list entry N_File.
                 ' When that file is missing, the step is skipped without any message.
                 If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
-                    ZallaTia.ZallaTia_FILE_COPIA(Me.PROCESS_Lista_Totale_File_Origine(N_File), Me.PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, True)
+                    ZallaTia.ZallaTia_FILE_COPIA(PROCESS_Lista_Totale_File_Origine(N_File), PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, True)
                 End If
 
             Case "4" 'TAGLIA
                 If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
-                    ZallaTia.ZallaTia_FILE_TAGLIA(Me.PROCESS_Lista_Totale_File_Origine(N_File), Me.PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, False)
+                    ZallaTia.ZallaTia_FILE_TAGLIA(PROCESS_Lista_Totale_File_Origine(N_File), PROCESS_Lista_Totale_File_Destinazione(N_File), TMP_Con_Sovrascrittura, 1, False)
                 End If
 
             Case "8" 'CANCELLA
                 If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
                     ' The file goes to the Recycle Bin. OnlyErrorDialogs lets the shell show its
                     ' error dialogs but not its progress dialog.
-                    My.Computer.FileSystem.DeleteFile(Me.PROCESS_Lista_Totale_File_Origine(N_File), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                    My.Computer.FileSystem.DeleteFile(PROCESS_Lista_Totale_File_Origine(N_File), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
                 End If
 
             Case "16" 'ELIMINA
                 If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
                     ' Kill removes the file permanently and never uses the Recycle Bin.
-                    Kill(Me.PROCESS_Lista_Totale_File_Origine(N_File))
+                    Kill(PROCESS_Lista_Totale_File_Origine(N_File))
                 End If
 
         End Select
@@ -71,8 +68,8 @@ Partial Public Class Form1
 
         ' The Single is rounded to an Integer for the bar, while the label keeps one decimal. For
         ' example, 0.375 over 1 shows "37.5%" and sets the bar to 38.
-        Me.ProgressBar_parziale.Value = Percentuale
-        Me.Label_Progress_parziale.Text = Format(Percentuale / 100, "0.0%")
+        ProgressBar_parziale.Value = Percentuale
+        Label_Progress_parziale.Text = Format(Percentuale / 100, "0.0%")
     End Sub
 
     Private Sub Gestisci_ProgressBar_Totale(ByVal Numeratore As Single, Optional Denominatore As Single = 1)
@@ -86,31 +83,31 @@ Partial Public Class Form1
         Dim Percentuale As Single = (100 * Numeratore) / Denominatore
         If Percentuale > 100 Then Percentuale = 100
 
-        Me.ProgressBar_totale.Value = Percentuale
-        Me.Label_Progress_totale.Text = Format(Percentuale / 100, "0.0%")
+        ProgressBar_totale.Value = Percentuale
+        Label_Progress_totale.Text = Format(Percentuale / 100, "0.0%")
     End Sub
 
     '####### START BUTTON
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         DateTimePicker1.Text = "10:00:00"
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Tic)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Tic)
     End Sub
 
     '####### TIMER
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
         'CONTATORE + PROGRESS BARS
-        DownBar_TT_time.Text = CStr(New TimeSpan(0, 0, Tmp_Cnt_Totale).ToString)
+        DownBar_TT_time.Text = New TimeSpan(0, 0, Tmp_Cnt_Totale).ToString
         ' The display above uses the total count before this increment, so the first tick shows
         ' 00:00:00. The partial counter rises by 100 before the division below, so it is never
         ' zero there.
-        Me.Tmp_Cnt_Parziale += 100
-        Me.Tmp_Cnt_Totale += 1
+        Tmp_Cnt_Parziale += 100
+        Tmp_Cnt_Totale += 1
 
-        If Me.JOB_Comando_Da_Eseguire = "2" Then
+        If JOB_Comando_Da_Eseguire = "2" Then
             ' The status is divided by 100 and passed over a denominator of 1. A status of 50
             ' therefore shows 50%.
-            Call Gestisci_ProgressBar_Parziale(ZallaTia.ZallaTia_Status_FILE_COPIA / 100, 1)
+            Gestisci_ProgressBar_Parziale(ZallaTia.ZallaTia_Status_FILE_COPIA / 100, 1)
             If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
                 Dim lngLen As Long = FileLen(PROCESS_Current_File)
                 ' Rate is status times file length divided by 100 per tick. For example, status 50
@@ -124,8 +121,8 @@ Partial Public Class Form1
             End If
         End If
 
-        If Me.JOB_Comando_Da_Eseguire = "4" Then
-            Call Gestisci_ProgressBar_Parziale(ZallaTia.ZallaTia_Status_FILE_TAGLIA / 100, 1)
+        If JOB_Comando_Da_Eseguire = "4" Then
+            Gestisci_ProgressBar_Parziale(ZallaTia.ZallaTia_Status_FILE_TAGLIA / 100, 1)
             If System.IO.File.Exists(PROCESS_Current_File) = True Then 'Controllo se il file esiste o meno
                 Dim lngLen As Long = FileLen(PROCESS_Current_File)
                 Label9.Text = ZallaTia.ZallaTia_BYTE_Converter((ZallaTia.ZallaTia_Status_FILE_TAGLIA * lngLen) / Tmp_Cnt_Parziale, 1) & "/S"
@@ -142,44 +139,44 @@ Partial Public Class Form1
 
     '####### BOTTONI
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Button)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         TextBox1.Text = ""
     End Sub
 
     Private Sub BTN_salva_come_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_salva_come.Click
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Button)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Try
             SaveFileDialog1.Filter = "MoveBot Job Files (*.mjf*)|*.mjf"   'apro la finestra di dialogo Salva che è un controllo standard
-            SaveFileDialog1.InitialDirectory = Me.JOB_User_Path 'mi metto nella cartella documenti Utente
+            SaveFileDialog1.InitialDirectory = JOB_User_Path 'mi metto nella cartella documenti Utente
             ' The job is saved only when the dialog returns OK.
-            If SaveFileDialog1.ShowDialog() = DialogResult.OK Then Call SALVA_JOB(SaveFileDialog1.FileName)
+            If SaveFileDialog1.ShowDialog() = DialogResult.OK Then SALVA_JOB(SaveFileDialog1.FileName)
         Catch ex As Exception
             ' The failing method and the message always go to the monitor. The message box appears
             ' only when OPZ_Mostra_MSG is 1.
             Dim Module_name As String = ex.TargetSite.ToString
             Dim ex_message As String = ex.Message
-            If Me.OPZ_Mostra_MSG = 1 Then MessageBox.Show(ex_message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            Call SCRIVI_NEL_MONITOR(Module_name, ex_message)
+            If OPZ_Mostra_MSG = 1 Then MessageBox.Show(ex_message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            SCRIVI_NEL_MONITOR(Module_name, ex_message)
         End Try
     End Sub
 
     Private Sub BTN_carica_job_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_carica_job.Click
-        If Me.Donkey_for_Sound_at_Start = True Then Call SUONA_WAV(Suono_Button)
+        If Donkey_for_Sound_at_Start = True Then SUONA_WAV(Suono_Button)
         Try
             OpenFileDialog1.Filter = "MoveBot Job Files (*.mjf*)|*.mjf"   'apro la finestra di dialogo Apri che è un controllo standard
-            OpenFileDialog1.InitialDirectory = Me.JOB_User_Path 'mi metto nella cartella documenti Utente
-            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then Call LOAD_JOB(OpenFileDialog1.FileName)
+            OpenFileDialog1.InitialDirectory = JOB_User_Path 'mi metto nella cartella documenti Utente
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then LOAD_JOB(OpenFileDialog1.FileName)
         Catch ex As Exception
             Dim Module_name As String = ex.TargetSite.ToString
             Dim ex_message As String = ex.Message
-            If Me.OPZ_Mostra_MSG = 1 Then MessageBox.Show(ex_message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            Call SCRIVI_NEL_MONITOR(Module_name, ex_message)
+            If OPZ_Mostra_MSG = 1 Then MessageBox.Show(ex_message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            SCRIVI_NEL_MONITOR(Module_name, ex_message)
         End Try
     End Sub
 
     '####### MENU PRINCIPALE
     Private Sub MP_Info_Aggiornamenti_Click(sender As Object, e As EventArgs) Handles MP_Info_Aggiornamenti.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         ' This form is disabled and loses TopMost while Form2 is shown on top. The user can then
         ' work only in Form2.
         Me.Enabled = False
@@ -197,11 +194,11 @@ Partial Public Class Form1
         ' Closing goes through the same exit routine as the menu, unless the exit is already
         ' confirmed. A False result cancels the close.
         If Not USCITA_CONFERMATA AndAlso ESCI_DA_MOVEBOT() = False Then e.Cancel = True
-        If Not e.Cancel Then Call NotifyIcon1.Dispose()
+        If Not e.Cancel Then NotifyIcon1.Dispose()
     End Sub
 
     Private Sub MP_Donazioni_Paypal_Click(sender As Object, e As EventArgs) Handles MP_Donazioni_Paypal.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Form3.Show()
     End Sub
 
@@ -226,7 +223,7 @@ Partial Public Class Form1
         Me.WindowState = FormWindowState.Minimized
         Me.ShowInTaskbar = False
         Me.Visible = False
-        NotifyIcon1.ShowBalloonTip(1500, Application.ProductName.ToString, Testo(Me.OPZ_Linguaggio, 0), ToolTipIcon.Info)
+        NotifyIcon1.ShowBalloonTip(1500, Application.ProductName, Testo(OPZ_Linguaggio, 0), ToolTipIcon.Info)
     End Sub
 
     Private Sub MP_Azioni_Nascondi_Click(sender As Object, e As EventArgs) Handles MP_Azioni_Nascondi.Click
@@ -247,15 +244,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MP_Azioni_LOG_visualizza_Click(sender As Object, e As EventArgs) Handles MP_Azioni_LOG_visualizza.Click
-        Call LOG_MANAGEMENT(0)
+        LOG_MANAGEMENT(0)
     End Sub
 
     Private Sub MP_Azioni_LOG_KillNow_Click(sender As Object, e As EventArgs) Handles MP_Azioni_LOG_KillNow.Click
-        Call LOG_MANAGEMENT(1)
+        LOG_MANAGEMENT(1)
     End Sub
 
     Private Sub MP_Donazioni_Sblocca_Codice_Click(sender As Object, e As EventArgs) Handles MP_Donazioni_Sblocca_Codice.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Me.Enabled = False
         Me.TopMost = False
         Form4.TopMost = True
@@ -267,27 +264,27 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Sblocca_Cartelle_Click(sender As Object, e As EventArgs) Handles Sblocca_Cartelle.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Form3.Show()
     End Sub
 
     Private Sub Sblocca_Tempo_Click(sender As Object, e As EventArgs) Handles Sblocca_Tempo.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Form3.Show()
     End Sub
 
     Private Sub Sblocca_Comando_Click(sender As Object, e As EventArgs) Handles Sblocca_Comando.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Form3.Show()
     End Sub
 
     Private Sub Sblocca_Estensioni_Click(sender As Object, e As EventArgs) Handles Sblocca_Estensioni.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Form3.Show()
     End Sub
 
     Private Sub Sblocca_Job_Click(sender As Object, e As EventArgs) Handles Sblocca_Job.Click
-        If Me.OPZ_Suono_ONOFF = 1 Then Call SUONA_WAV(11)
+        If OPZ_Suono_ONOFF = 1 Then SUONA_WAV(11)
         Form3.Show()
     End Sub
 
@@ -302,9 +299,8 @@ Partial Public Class Form1
         Testo(5, 0) = "A página será aberta em seu navegador."
         Testo(6, 0) = "Страница откроется в браузере."
 
-        ' This is read as (result = Ok) = True. The caption is the same text with any colons
-        ' removed.
-        If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
+        ' The caption is the same text with any colons removed.
+        If MsgBox(Testo(OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok Then
             Try
                 ' The form is minimized after the browser starts. A failure shows the full
                 ' exception text.
@@ -326,7 +322,7 @@ Partial Public Class Form1
         Testo(5, 0) = "A página será aberta em seu navegador."
         Testo(6, 0) = "Страница откроется в браузере."
 
-        If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
+        If MsgBox(Testo(OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok Then
             Try
                 System.Diagnostics.Process.Start("http://www.author-blog.example/")
                 WindowState = FormWindowState.Minimized
@@ -346,7 +342,7 @@ Partial Public Class Form1
         Testo(5, 0) = "A página será aberta em seu navegador."
         Testo(6, 0) = "Страница откроется в браузере."
 
-        If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
+        If MsgBox(Testo(OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok Then
             Try
                 System.Diagnostics.Process.Start("https://www.fatcow.com/free-icons/")
                 WindowState = FormWindowState.Minimized
@@ -366,7 +362,7 @@ Partial Public Class Form1
         Testo(5, 0) = "A página será aberta em seu navegador."
         Testo(6, 0) = "Страница откроется в браузере."
 
-        If MsgBox(Testo(Me.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(Me.OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok = True Then
+        If MsgBox(Testo(OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, Testo(OPZ_Linguaggio, 0).Replace(":", "")) = MsgBoxResult.Ok Then
             Try
                 System.Diagnostics.Process.Start("http://www.author-blog.example/movebot-free-edition-official-page/")
                 WindowState = FormWindowState.Minimized

@@ -380,10 +380,9 @@ Public Class Form3
 
         Dim TEXT_Messangestart(,) As Object = {{"The message will be sent from your e-mail client."}, {"Il messaggio verrà inviato dal tuo client di posta elettronica."}, {"Le message sera envoyé de votre client de messagerie."}, {"Die Nachricht wird von Ihrem e-Mail-Client gesendet werden."}, {"Se enviará el mensaje de tu cliente de correo electrónico."}, {"A mensagem será enviada do seu cliente de e-mail."}, {"Сообщение будет отправлено от вашего клиента электронной почты."}}
 
-        ' The comparison parses as (MsgBox(...) = MsgBoxResult.Ok) = True, so the mail client is
-        ' started only when OK is pressed. Cancel, or closing the box, leaves everything as it
-        ' was.
-        If MsgBox(TEXT_Messangestart(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok = True Then
+        ' The mail client is started only when OK is pressed. Cancel, or closing the box, leaves
+        ' everything as it was.
+        If MsgBox(TEXT_Messangestart(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok Then
 
             Try
 
@@ -483,7 +482,7 @@ Public Class Form3
 
         ' The row of the inline table is the language index. The title is TEXT_label10 without its
         ' colon, so "Information:" becomes "Information".
-        If MsgBox((New Object(,) {{"The page will open in your browser."}, {"La pagina verrà aperta nel tuo browser."}, {"La page s’ouvrira dans votre navigateur."}, {"Die Seite wird im Browser geöffnet."}, {"La página se abrirá en su navegador."}, {"A página será aberta em seu navegador."}, {"Страница откроется в браузере."}})(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok = True Then
+        If MsgBox((New Object(,) {{"The page will open in your browser."}, {"La pagina verrà aperta nel tuo browser."}, {"La page s’ouvrira dans votre navigateur."}, {"Die Seite wird im Browser geöffnet."}, {"La página se abrirá en su navegador."}, {"A página será aberta em seu navegador."}, {"Страница откроется в браузере."}})(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok Then
 
             Try
 
@@ -507,7 +506,7 @@ Public Class Form3
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        If MsgBox((New Object(,) {{"The page will open in your browser."}, {"La pagina verrà aperta nel tuo browser."}, {"La page s’ouvrira dans votre navigateur."}, {"Die Seite wird im Browser geöffnet."}, {"La página se abrirá en su navegador."}, {"A página será aberta em seu navegador."}, {"Страница откроется в браузере."}})(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok = True Then
+        If MsgBox((New Object(,) {{"The page will open in your browser."}, {"La pagina verrà aperta nel tuo browser."}, {"La page s’ouvrira dans votre navigateur."}, {"Die Seite wird im Browser geöffnet."}, {"La página se abrirá en su navegador."}, {"A página será aberta em seu navegador."}, {"Страница откроется в браузере."}})(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok Then
 
             Try
 
@@ -579,7 +578,7 @@ Public Class Form3
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
-        If MsgBox((New Object(,) {{"The page will open in your browser."}, {"La pagina verrà aperta nel tuo browser."}, {"La page s’ouvrira dans votre navigateur."}, {"Die Seite wird im Browser geöffnet."}, {"La página se abrirá en su navegador."}, {"A página será aberta em seu navegador."}, {"Страница откроется в браузере."}})(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok = True Then
+        If MsgBox((New Object(,) {{"The page will open in your browser."}, {"La pagina verrà aperta nel tuo browser."}, {"La page s’ouvrira dans votre navigateur."}, {"Die Seite wird im Browser geöffnet."}, {"La página se abrirá en su navegador."}, {"A página será aberta em seu navegador."}, {"Страница откроется в браузере."}})(Form1.OPZ_Linguaggio, 0), MsgBoxStyle.OkCancel, TEXT_label10.Replace(":", "")) = MsgBoxResult.Ok Then
 
             Try
 
