@@ -15,8 +15,6 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "PUNTO A"
-
 #Region "Costante"
     ''' <summary>
     ''' The encode and decode calls for the settings file both take this constant, so a file saved
@@ -25,25 +23,7 @@ Partial Public Class Form1
     Private Const Codice_Est_Per = "Ing. Welrerel Privilor"
 #End Region
 
-#Region "PUNTO A: AREA DICHIARAZIONE VARIABILI"
-
-#Region "PUNTO A: GESTIONE OPZIONI"
-#End Region
-
-
-#Region "PUNTO A: GESTIONE ESTENSIONI PERSONALIZZATE"
-
-#End Region
-
-#End Region
-#End Region
-
-#Region "PUNTO B"
-#End Region
-
-
-#Region "PUNTO A: GESTIONE OPZIONI"
-#Region "PUNTO C: FUNZIONE - Carica e Scrive al Messaggio di Benvenuto"
+#Region "FUNZIONE - Carica e Scrive al Messaggio di Benvenuto"
     ''' <summary>
     ''' Clears the monitor and writes the banner. Log_Path must point to an existing file, because
     ''' FileLen throws when it is missing.
@@ -88,7 +68,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "PUNTO C: FUNZIONE SCRIVI IN TEMPO REALE NELLA CASELLA DEL LISTBOX - IN BASE ALLA LINGUA DELL'INTERFACCIA"
+#Region "FUNZIONE SCRIVI IN TEMPO REALE NELLA CASELLA DEL LISTBOX - IN BASE ALLA LINGUA DELL'INTERFACCIA"
     ''' <summary>
     ''' Every line gets a timestamp and goes to both the list and the log. An empty Messaggio_B
     ''' leaves out the " : " separator.
@@ -119,7 +99,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "PUNTO C: FUNZIONE RIPRODUTTORE FILE WAV"
+#Region "FUNZIONE RIPRODUTTORE FILE WAV"
     ''' <summary>
     ''' Sounds play only when OPZ_Suono_ONOFF is 1. Values outside 1 to 21 play nothing. Background
     ''' mode returns at once, so the sorting never waits for the sound.
@@ -155,7 +135,7 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "PUNTO C: FUNZIONE PER SALVARE O CARICARE DATI DAL FILE DI CONFIGURAZIONE - DETTAGLIO0"
+#Region "FUNZIONE PER UNIRE LE ESTENSIONI DEI TIPI COMUNI"
     ''' <summary>
     ''' Joins the lists of the checked categories in a fixed order, separated by commas. For
     ''' example, audio "mp3,wav" plus video "avi" gives "mp3,wav,avi". A category with an empty list
@@ -202,7 +182,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "PUNTO C: FUNZIONE PER LEGGERE E INSERIRE LE ESTENSIONI NEL BOX DI TESTO"
+#Region "FUNZIONE PER LEGGERE E INSERIRE LE ESTENSIONI NEL BOX DI TESTO"
     ''' <summary>
     ''' On first run the file is created holding the default list, so the read below always finds a
     ''' file. Only the first line of the file is read.
@@ -244,7 +224,7 @@ Partial Public Class Form1
 #End Region
 
 
-#Region "PUNTO C: FUNZIONE PER SALVARE LE ESTENSIONI NEL FILE DI CONFIGURAZIONE"
+#Region "FUNZIONE PER SALVARE LE ESTENSIONI NEL FILE DI CONFIGURAZIONE"
     ''' <summary>
     ''' Returns True only after the file has been written and closed, and False after the error has
     ''' been reported.
@@ -274,14 +254,6 @@ Partial Public Class Form1
             SALVA_ESTENSIONI_PERSONALIZZATE = False
         End Try
     End Function
-
-#End Region
-#End Region
-
-#Region "INTERFACCIA DI GESTIONE"
-#End Region
-
-#Region "PUNTO C: FUNZIONE RIPRODUTTORE FILE WAV"
 
 #End Region
 
