@@ -5,7 +5,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-#Region " SCATTEN.SUB (chiamate da thread per consentire di cambiare l'interfaccia dell'utente condiviso con altri thread) "
+#Region " TESTI DELL'INTERFACCIA NELLA LINGUA SCELTA "
 
     ''' <summary>
     ''' Sets the Text of every localized control and tooltip on the form for the chosen language,
