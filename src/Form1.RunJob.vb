@@ -4,7 +4,7 @@ Imports System.Drawing.Drawing2D
 Imports System.Threading
 Imports System.Management
 Imports system.Text
-Imports ZALLATIA_DLL
+Imports MoveBot_4_0_Test.ZallaTia
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
