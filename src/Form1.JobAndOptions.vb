@@ -239,10 +239,12 @@ Partial Public Class Form1
                 JOB_Timer_Data = Riga
                 Dim Valore_DATA() As String
                 ' Stored as day/month/year, so "25/12/2016" splits into 25, 12 and 2016 and
-                ' becomes New DateTime(2016, 12, 25).
+                ' becomes New DateTime(2016, 12, 25). A date before the picker's earliest day (today)
+                ' leaves the picker there, so the lines after it are still read.
                 Valore_DATA = Split(JOB_Timer_Data, "/", )
                 'data è dd/mm/aaaa
-                DateTimePicker4.Value = New DateTime(Val(Valore_DATA.GetValue(2)), Val(Valore_DATA.GetValue(1)), Val(Valore_DATA.GetValue(0)))
+                Dim Data_Salvata As New DateTime(Val(Valore_DATA.GetValue(2)), Val(Valore_DATA.GetValue(1)), Val(Valore_DATA.GetValue(0)))
+                If Data_Salvata >= DateTimePicker4.MinDate Then DateTimePicker4.Value = Data_Salvata
 
 
                 Riga = ZallaTia.ZallaTia_STRING_DECRIPTA_1_0(objReader.ReadLine, Codice_Est_Per)

@@ -91,6 +91,20 @@ Public Class JobTests
         Assert.AreEqual({"/data/in", "/data/more"}, form.JOB_Cartelle_di_Origine, "Cancel loads nothing")
         useDialog("BTN_carica_job_Click", bad, DialogResult.OK)
         StringAssert.Contains("{ LOAD_JOB } :Error Message: ", LogText())
+
+        ' A job saved on an earlier day: the lines after its date load too.
+        form.NumericUpDown1.Value = 7
+        form.HH_RadioButton.Checked = True
+        form.Sniffer_CheckBox.Checked = True
+        form.JOB_Timer_Data = Now.AddDays(-1).ToString("dd'/'MM'/'yyyy")
+        CallPrivate(form, "SALVA_JOB", mjf)
+        form = StartForm1()
+        form.OPZ_Mostra_MSG = 0
+        CallPrivate(form, "LOAD_JOB", mjf)
+        Assert.AreEqual(7, form.NumericUpDown1.Value)
+        Assert.IsTrue(form.HH_RadioButton.Checked)
+        Assert.IsTrue(form.Sniffer_CheckBox.Checked)
+        StringAssert.DoesNotContain("{ LOAD_JOB }", LogText())
     End Sub
 
     <Test>
