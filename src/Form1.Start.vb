@@ -85,6 +85,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono raises Load again when the tray's Show brings back a window that ShowInTaskbar made anew:
+        ' the start-up, which sets this flag at its end, runs once.
+        If Donkey_for_Sound_at_Start Then Exit Sub
         LOAD_CREA_FILE_LOG()
 
         OPZ_Suono_ONOFF = 0

@@ -10,11 +10,15 @@ Public Class WindowTests
     <Test>
     Public Sub TrayShowItemBringsTheHiddenWindowBack()
         Dim form As Form1 = StartForm1()
+        form.OPZ_AutoTray = 1
         form.MP_Azioni_Nascondi.PerformClick()
         Assert.IsFalse(form.Visible)
         Assert.IsTrue(form.NotifyIcon1.Visible)
+        Dim logBefore As String = LogText()
         form.ToolStripMenuItem1.PerformClick()
-        Assert.IsTrue(form.Visible)
+        WaitFor(Function() False, 1)
+        Assert.IsTrue(form.Visible, "start in tray does not hide it again")
+        Assert.AreEqual(logBefore, LogText(), "the start-up does not run again")
     End Sub
 
     <Test>
